@@ -395,4 +395,29 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' 保存・呼込に使うフォルダが無ければ作る。
+    ''' </summary>
+    Private Sub ファイルformcheck()
+        For Each f In {".\Data\Backup", ".\Data\AutoBackup", ".\Data\ExcelCVSdata", ".\Data\AbsenceData", ".\Data\LastTime", ".\Data\RealTotal\CumulativeTotal", ".\Data\PrintImageData", ".\Excel"}
+            If Not System.IO.Directory.Exists(f) Then System.IO.Directory.CreateDirectory(f)
+        Next
+    End Sub
+
+    ' 以下は issue 5 (Form1 core) が書くまでの空の本体。
+    Public Sub InputSurvey()
+    End Sub
+    Private Sub 入力処理()
+    End Sub
+    Private Sub 重複確認Form1()
+    End Sub
+    Public Sub TeacherSubject()
+    End Sub
+    Private Sub 自動4()
+    End Sub
+    Private Sub 重複教師教科処理()
+    End Sub
+    Private Sub 再計算処理()
+    End Sub
+
 End Class

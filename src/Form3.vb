@@ -460,4 +460,13 @@ Partial Public Class Form3
             streamWriter.Close()
         End If
     End Sub
+
+    ' 以下は issue 3 (Form3 settings) が書くまでの仮の宣言と空の本体。
+    Public num As Integer
+    Public num1 As Integer
+    Public num2 As Integer
+    Public num3 As Integer
+    Private Sub 年間時数表()
+    End Sub
+
 End Class

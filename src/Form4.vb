@@ -33,4 +33,8 @@ Partial Public Class Form4
         MessageBox.Show("データをgrade1配列に反映しました。" & System.Environment.NewLine & "データは保存していません。")
     End Sub
 
+    ' issue 4 (grade tables) が書くまでの空の本体。
+    Private Function 空白確認() As Boolean
+    End Function
+
 End Class

@@ -44,4 +44,8 @@ Partial Public Class Form5
 
     End Sub
 
+    ' issue 4 (grade tables) が書くまでの空の本体。
+    Private Function 空白確認() As Boolean
+    End Function
+
 End Class

@@ -39,4 +39,9 @@ Partial Public Class Form6
         MessageBox.Show("データをgrade3配列に反映しました。" & Environment.NewLine & "データは保存していません。")
 
     End Sub
+
+    ' issue 4 (grade tables) が書くまでの空の本体。
+    Private Function 空白確認() As Boolean
+    End Function
+
 End Class

@@ -1,0 +1,2 @@
+Public Class Form15
+End Class
