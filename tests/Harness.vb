@@ -53,8 +53,9 @@ Friend Module Harness
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
-        For Each f In {"Form1", "Form2", "Form3", "Form4", "Form5", "Form6", "Form7", "Form8", "Form9", "Form10", "Form11", "Form12", "Form13", "Form14", "Form15"}
-            Dim inst = CallByName(Forms(), f, CallType.Get)
+        ' The default instances stand in MyForms' fields; a disposed one is made anew on its next use.
+        For Each fi In Forms().GetType().GetFields()
+            Dim inst = TryCast(fi.GetValue(Forms()), Form)
             If inst IsNot Nothing Then inst.Dispose()
         Next
     End Sub
