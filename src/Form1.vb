@@ -135,6 +135,9 @@ Partial Public Class Form1
         atai2 = 1
         atai3 = 0
         atai4 = 10
+        atai5 = Now.Year
+        atai6 = Now.Month
+        fosi = 1
         mode = 1
         modej = 0
         yobiokf4 = False

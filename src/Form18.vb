@@ -71,7 +71,7 @@ Public Class Form18
             dt.Columns.Add(i.ToString())
         Next
         'DateGridView1に列・行の部屋番号を行数のパラメータとして行追加メソッドに渡す
-        For i = 1 To 26
+        For i = 1 To 27
             dt.Rows.Add(i)
         Next
 
@@ -86,8 +86,6 @@ Public Class Form18
         For i = 1 To 36
             DataGridView1.Columns(i).Width = haba
         Next
-        ' Index 26 exists only as the grid's trailing new row. The table has 26 rows (0 to 25),
-        ' and AllowUserToAddRows is left at its default.
         For i = 2 To 26 '授業の行
             DataGridView1.Rows(i).Height = 18
         Next
@@ -104,7 +102,6 @@ Public Class Form18
         DataGridView1.Rows(2).DividerHeight = 2
         DataGridView1.Rows(10).DividerHeight = 2
         DataGridView1.Rows(18).DividerHeight = 2
-        ' This is the trailing new row, index 26, described above.
         DataGridView1.Rows(26).DividerHeight = 1
 
 
@@ -297,7 +294,6 @@ Public Class Form18
         TextBox6.Text = Form1.atai6.ToString
 
         haba = 45
-        mode = Form1.mode
 
         ' Form1.fosi must be 1 to 3. Any other value leaves fosi unchanged (0 on first load), and
         ' New Font with size 0 throws ArgumentException.
@@ -310,17 +306,7 @@ Public Class Form18
                 fosi = 11
         End Select
 
-        ' Only modes 1 to 4 build a grid; any other mode leaves it empty.
-        Select Case mode
-            Case 1
-                規定画面()
-            Case 2
-                横短縮画面()
-            Case 3
-                縦短縮画面()
-            Case 4
-                縦横短縮画面()
-        End Select
+        画面作成()
         ' The grid is built before the window is minimized. Form19 is then shown on top.
         If WindowState = FormWindowState.Normal Then
             WindowState = FormWindowState.Minimized
@@ -352,7 +338,7 @@ Public Class Form18
             dt.Columns.Add(i.ToString())
         Next
         'DateGridView1に列・行の部屋番号を行数のパラメータとして行追加メソッドに渡す
-        For i = 1 To 26
+        For i = 1 To 27
             dt.Rows.Add(i)
         Next
 
@@ -490,8 +476,8 @@ Public Class Form18
             DataGridView1.Columns(b).Resizable = DataGridViewTriState.False
         Next
 
-        ' Locks rows 1 to cnum + 4. Form1.cnum must be at most 22, or Rows(b + 1) runs past the
-        ' last row (index 26).
+        ' Locks rows 1 to cnum + 4. Form1.cnum must be at most 23, or Rows(b + 1) runs past the
+        ' last row (index 27).
         Dim f As Integer = Form1.cnum + 3
         For b = 0 To f
             DataGridView1.Rows(b + 1).Resizable = DataGridViewTriState.False
@@ -948,6 +934,24 @@ Public Class Form18
                 DataGridView1.GridColor = Color.LightGray
             Case 5
                 DataGridView1.GridColor = Color.White
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Builds the grid in the layout that Form1.mode names.
+    ''' </summary>
+    Public Sub 画面作成()
+        mode = Form1.mode
+        ' Only modes 1 to 4 build a grid; any other mode leaves it empty.
+        Select Case mode
+            Case 1
+                規定画面()
+            Case 2
+                横短縮画面()
+            Case 3
+                縦短縮画面()
+            Case 4
+                縦横短縮画面()
         End Select
     End Sub
 

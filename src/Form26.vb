@@ -36,11 +36,11 @@ Public Class Form26
                 table.Columns.Add(sec.ToString)
             Next
             If Form1.mode = 3 Or Form1.mode = 4 Then
-                For grp = 1 To Form1.cnum + 4
+                For grp = 1 To Form1.cnum + 5
                     table.Rows.Add(grp)
                 Next
             Else
-                For grp = 1 To 25
+                For grp = 1 To 26
                     table.Rows.Add(grp)
                 Next
             End If

@@ -23,7 +23,7 @@ Public Class Form29
                 dataTable.Columns.Add(i.ToString)
             Next
 
-            For i = 1 To Form1.num + 1
+            For i = 1 To Form1.num + 2
                 dataTable.Rows.Add(i)
             Next
             Me.DataGridView1.DataSource = dataTable
