@@ -396,4 +396,14 @@ Partial Public Class Form1
         Next kA
 
     End Sub
+
+    Private Sub Button34_Click(sender As Object, e As EventArgs) Handles Button34.Click
+        Form18.Show()
+        Form29.Show()
+        Form26.Show()
+        Form16.Show()
+        Form28.Show()
+        Form31.Show()
+        Form19.Button9.Show()
+    End Sub
 End Class

@@ -32,6 +32,6 @@ Public Class Form19
     End Sub
 
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
-        'Form31.印刷拡大()
+        Form31.印刷拡大()
     End Sub
 End Class

@@ -451,7 +451,7 @@ Public Class Form31
             End If
             ' GetFullPath resolves the relative path against the current working directory, which
             ' is not necessarily the program folder.
-            Dim initialPath As String = Path.GetFullPath(".\data\PrintImageData\")
+            Dim initialPath As String = Path.GetFullPath(".\Data\PrintImageData\")
 
             Dim sfd As New SaveFileDialog()
             Dim str01 As String = TextBox17.Text
@@ -474,7 +474,7 @@ Public Class Form31
     End Sub
 
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
-        Dim initialPath As String = Path.GetFullPath(".\data\PrintImageData\")
+        Dim initialPath As String = Path.GetFullPath(".\Data\PrintImageData\")
         Dim defD As New OpenFileDialog()
         Dim str01 As String = TextBox18.Text
         defD.FileName = initialPath + str01
@@ -517,7 +517,7 @@ Public Class Form31
 
         '''' 枠付き画像設定  1'''
         'ファイル開く設定
-        Dim s1 As String = System.IO.Path.GetFullPath(".\data\PrintImageData\" + TextBox23.Text)
+        Dim s1 As String = System.IO.Path.GetFullPath(".\Data\PrintImageData\" + TextBox23.Text)
         ' When the file is missing, the method stops with areas 1 to 4 already on the canvas and
         ' area 5 left white.
         If Not System.IO.File.Exists(s1) Then
@@ -582,7 +582,7 @@ Public Class Form31
     End Sub
 
     Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
-        Dim initialPath As String = Path.GetFullPath(".\data\PrintImageData\")
+        Dim initialPath As String = Path.GetFullPath(".\Data\PrintImageData\")
         Dim defD As New OpenFileDialog()
         Dim str01 As String = TextBox23.Text
         defD.FileName = initialPath + str01
@@ -661,7 +661,7 @@ Public Class Form31
     End Sub
 
     Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
-        Dim initialPath As String = Path.GetFullPath(".\data\PrintImageData\")
+        Dim initialPath As String = Path.GetFullPath(".\Data\PrintImageData\")
         Dim defD As New OpenFileDialog()
         Dim str01 As String = TextBox28.Text
         defD.FileName = initialPath + str01
@@ -756,7 +756,7 @@ Public Class Form31
     End Sub
 
     Private Sub Button23_Click(sender As Object, e As EventArgs) Handles Button23.Click
-        Dim initialPath As String = Path.GetFullPath(".\data\PrintImageData\")
+        Dim initialPath As String = Path.GetFullPath(".\Data\PrintImageData\")
         Dim defD As New OpenFileDialog()
         Dim str01 As String = TextBox37.Text
         defD.FileName = initialPath + str01
@@ -776,7 +776,7 @@ Public Class Form31
     End Sub
 
     Private Sub Button26_Click(sender As Object, e As EventArgs) Handles Button26.Click
-        Dim initialPath As String = Path.GetFullPath(".\data\PrintImageData\")
+        Dim initialPath As String = Path.GetFullPath(".\Data\PrintImageData\")
         Dim defD As New OpenFileDialog()
         Dim str01 As String = TextBox38.Text
         defD.FileName = initialPath + str01
@@ -1107,7 +1107,7 @@ Public Class Form31
     Sub AutoLoad()
 
         Dim sr As StreamReader = Nothing
-        Dim s01 As String = System.IO.Path.GetFullPath(".\data\LastTime\PrintFreeDataBackup01.txt")
+        Dim s01 As String = System.IO.Path.GetFullPath(".\Data\LastTime\PrintFreeDataBackup01.txt")
         Dim ofd As New OpenFileDialog()
         Try
             ' A missing file, an empty file (ReadLine returns Nothing, so Split fails) or a line
