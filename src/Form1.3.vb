@@ -1,3 +1,5 @@
+Imports Excel = Microsoft.Office.Interop.Excel
+
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -268,5 +270,66 @@ Partial Public Class Form1
         Next
     End Sub
 
+    Private Sub Button25_Click(sender As Object, e As EventArgs) Handles Button25.Click
+        '週教科時間数表示
+        Form16.Show()
+    End Sub
+
+    Private Sub Button28_Click(sender As Object, e As EventArgs) Handles Button28.Click
+        '累積データ表示（Form16の週までの累計数表示）
+        Form16.Show()
+        Form16.Button2.PerformClick()
+    End Sub
+
+    Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click, Button32.Click
+        'VB変換用・印刷用Excel起動（ブックは開いたまま）
+        Dim xlApp As New Excel.Application()
+        xlApp.Visible = True
+        Excelブック呼込(xlApp, If(sender Is Button24, "Opagg.xlsx", "Print.xlsx"))
+    End Sub
+
+    Private Sub Button30_Click(sender As Object, e As EventArgs) Handles Button30.Click
+        '印刷用Excelへ書込（学級rは行r+2、時限cは列c+2、学級名はB列）
+        Dim xlApp As New Excel.Application()
+        Dim xlWorkbook As Excel.Workbook = Excelブック呼込(xlApp, "Print.xlsx")
+        If xlWorkbook Is Nothing Then
+            Return
+        End If
+        Try
+            Dim xlWorksheet = CType(xlWorkbook.Sheets(1), Excel.Worksheet)
+            For r = 1 To 24
+                xlWorksheet.Range("b2").Offset(r, 0).Value = classname(r)
+                For c = 1 To 35
+                    xlWorksheet.Range("b2").Offset(r, c).Value = cellsubject(c, r)
+                Next
+            Next
+            xlWorkbook.Save()
+            xlWorkbook.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "保存できませんでした。")
+        Finally
+            xlApp.Quit()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' .\Excel から選んだブックを xlApp で開く。無いときは Form16 と同じメッセージを出し、
+    ''' Excel を終えて Nothing を返す。
+    ''' </summary>
+    Private Function Excelブック呼込(xlApp As Excel.Application, name As String) As Excel.Workbook
+        Dim S As String = System.IO.Path.GetFullPath(".\Excel\")
+        Dim fd As New OpenFileDialog
+        fd.FileName = S & name
+        fd.InitialDirectory = S
+        fd.Title = "開くExcelファイルを選択してください"
+        If fd.ShowDialog() = DialogResult.OK Then
+        End If
+        If Not System.IO.File.Exists(fd.FileName) Then
+            MessageBox.Show("ファイルが見つかりません: " & fd.FileName)
+            xlApp.Quit()
+            Return Nothing
+        End If
+        Return xlApp.Workbooks.Open(fd.FileName)
+    End Function
 
 End Class

@@ -32,7 +32,7 @@ Public Class Form16
                 dt.Columns.Add(i.ToString())
             Next i
             'データを入れる
-            For i = 1 To 25
+            For i = 1 To 26
                 dt.Rows.Add(i)
             Next i
             DataGridView1.GridColor = Color.Black
@@ -53,8 +53,6 @@ Public Class Form16
             Next i
 
             For i = 2 To 25
-                ' The table holds rows 0–24; index 25 is the grid's trailing new row, which the
-                ' designer leaves enabled.
                 DataGridView1.Rows(i).Height = 18
             Next i
             '行の高さ調整
@@ -176,7 +174,7 @@ Public Class Form16
     Sub AutoLoad()
         ' テキストファイルの内容をStreamReaderで読み込む
         Dim SR As StreamReader = Nothing
-        Dim rfilename1 = System.IO.Path.GetFullPath(".\data\LastTime\Form16LastBackup01.txt")
+        Dim rfilename1 = System.IO.Path.GetFullPath(".\Data\LastTime\Form16LastBackup01.txt")
         Dim ofdDef As New OpenFileDialog
         Try
             'StreamReader の新しいインスタンスを生成する
@@ -205,6 +203,7 @@ Public Class Form16
     End Sub
 
     Private Sub Form16_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        numcheck = 1
         Call AutoLoad()
         Call 迄表示(0)
         rukeihan = False
@@ -212,7 +211,6 @@ Public Class Form16
         GroupBox3.Hide()
         GroupBox5.Hide()
         GroupBox6.Hide()
-        numcheck = 1
     End Sub
     Dim numcheck As Integer
     Dim rukeihan As Boolean
@@ -530,6 +528,7 @@ Public Class Form16
                 'Excelファイルを開く
                 xlWorkbook = xlApp.Workbooks.Open(excelFilePath)
                 xlWorksheet = CType(xlWorkbook.Sheets(1), Excel.Worksheet)
+                Call 累計呼び込み()
 
                 Dim i, j As Integer
                 Dim weekno As Integer = Integer.Parse(TextBox3.Text)
@@ -607,9 +606,10 @@ Public Class Form16
         If TextBox1.Text = "" Then
             TextBox1.Text = "0"
         End If
-        ' Values over 50 leave numcheck and the button captions unchanged.
+        ' Values over 50 put the last week back, leaving numcheck and the button captions unchanged.
         If Integer.Parse(TextBox1.Text) > 50 Then
             MessageBox.Show("0～50以内の範囲を入力してください。")
+            TextBox1.Text = numcheck.ToString()
             Return
         Else
             numcheck = Integer.Parse(TextBox1.Text)
