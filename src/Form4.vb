@@ -4,7 +4,7 @@ Partial Public Class Form4
     Public yobiok As Boolean
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
 
-    Private Sub Button116_Click(sender As Object, e As EventArgs)
+    Private Sub Button116_Click(sender As Object, e As EventArgs) Handles Button116.Click, Button114.Click
         Dim hantei As Boolean = 空白確認()
         ' If any cell is blank, nothing is copied and yobiok keeps its value.
         If hantei = False Then
@@ -27,14 +27,20 @@ Partial Public Class Form4
             Next
         Next
         yobiok = True
+        Form1.yobiokf4 = True
 
         ' The panel turns light blue only when yobiok, yobiokf5 and yobiokf6 are all True.
         If yobiok And Form1.yobiokf5 And Form1.yobiokf6 Then Form1.GroupBox2.BackColor = Color.LightBlue
         MessageBox.Show("データをgrade1配列に反映しました。" & System.Environment.NewLine & "データは保存していません。")
     End Sub
 
-    ' issue 4 (grade tables) が書くまでの空の本体。
+    Private Sub Form4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        yobiok = GradeTable.作成(Me, 1)
+        Form1.yobiokf4 = yobiok
+    End Sub
+
     Private Function 空白確認() As Boolean
+        Return GradeTable.空白確認(DataGridView1)
     End Function
 
 End Class

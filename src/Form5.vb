@@ -5,7 +5,7 @@ Partial Public Class Form5
 
     Public yobiok As Boolean
 
-    Private Sub Button116_Click(sender As Object, e As EventArgs)
+    Private Sub Button116_Click(sender As Object, e As EventArgs) Handles Button116.Click, Button114.Click
         Dim t As Boolean
         ' The check runs before any copying, so a grid with blanks never partly overwrites grade2.
         t = 空白確認()
@@ -34,6 +34,7 @@ Partial Public Class Form5
         Next
 
         yobiok = True
+        Form1.yobiokf5 = True
 
         ' The highlight appears only when yobiokf4 and yobiokf6 are also set.
         If yobiok = True And Form1.yobiokf4 = True And Form1.yobiokf6 = True Then
@@ -44,8 +45,13 @@ Partial Public Class Form5
 
     End Sub
 
-    ' issue 4 (grade tables) が書くまでの空の本体。
+    Private Sub Form5_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        yobiok = GradeTable.作成(Me, 2)
+        Form1.yobiokf5 = yobiok
+    End Sub
+
     Private Function 空白確認() As Boolean
+        Return GradeTable.空白確認(DataGridView1)
     End Function
 
 End Class

@@ -4,7 +4,7 @@ Partial Public Class Form6
     Friend WithEvents DataGridView1 As DataGridView
     Public yobiok As Boolean
 
-    Private Sub Button116_Click(sender As Object, e As EventArgs)
+    Private Sub Button116_Click(sender As Object, e As EventArgs) Handles Button116.Click, Button114.Click
 
         Dim haks As Boolean
         haks = 空白確認()
@@ -30,6 +30,7 @@ Partial Public Class Form6
         Next
 
         yobiok = True
+        Form1.yobiokf6 = True
 
         ' The panel is recolored only when yobiok, yobiokf5 and yobiokf4 are all True. Otherwise
         ' its color is left as is.
@@ -40,8 +41,13 @@ Partial Public Class Form6
 
     End Sub
 
-    ' issue 4 (grade tables) が書くまでの空の本体。
+    Private Sub Form6_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        yobiok = GradeTable.作成(Me, 3)
+        Form1.yobiokf6 = yobiok
+    End Sub
+
     Private Function 空白確認() As Boolean
+        Return GradeTable.空白確認(DataGridView1)
     End Function
 
 End Class

@@ -49,7 +49,7 @@ Friend Module Harness
         Directory.SetCurrentDirectory(dir)
     End Sub
 
-    Private Sub CloseAll()
+    Friend Sub CloseAll()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
