@@ -733,18 +733,12 @@ Partial Public Class Form1
         Form4.TopMost = False
     End Sub
 
-    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
-        Form5.Show()
-        Form5.TopMost = True
-        Form5.WindowState = FormWindowState.Normal
-        Form5.TopMost = False
-    End Sub
-
-    Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
-        Form6.Show()
-        Form6.TopMost = True
-        Form6.WindowState = FormWindowState.Normal
-        Form6.TopMost = False
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click, Button19.Click
+        Dim f As Form = If(sender Is Button18, Form5, Form6)
+        f.Show()
+        f.TopMost = True
+        f.WindowState = FormWindowState.Normal
+        f.TopMost = False
     End Sub
 
     Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
