@@ -21,6 +21,7 @@ Partial Public Class Form1
             Next
         Next
         tempok = True
+        temprange = {co1, ro1, co2, ro2}
         Button26.Show()
 
         '貼付け表示
@@ -86,11 +87,14 @@ Partial Public Class Form1
         Form2.TopMost = True
         TopMost = False
     End Sub
-    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+    ''' <summary>
+    ''' Button31 (印刷用data保存) saves the same layout into ExcelCVSdata, the folder CVStext reads.
+    ''' </summary>
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click, Button31.Click
         Dim writestr As String
         writestr = Now.ToString("yyyy/MM/dd HH:mm:ss")
         Dim Sr As System.IO.StreamWriter = Nothing
-        Dim S As String = System.IO.Path.GetFullPath(".\Data\Backup\")
+        Dim S As String = System.IO.Path.GetFullPath(If(sender Is Button31, ".\Data\ExcelCVSdata\", ".\Data\Backup\"))
         Dim fd As New SaveFileDialog()
         fd.FileName = S
         fd.InitialDirectory = S
@@ -352,6 +356,7 @@ Partial Public Class Form1
         Next
 
         tempok = True
+        temprange = {co1, ro1, co2, ro2}
         Button26.Show()
 
         '置き換
@@ -602,11 +607,14 @@ Partial Public Class Form1
         Dim z = (From x In teacherhours Distinct Order By x Descending Select x).ToList
         Dim y = z.ToArray
         For i = 1 To num
-            teacherhoursnum(i) = y(i)
+            teacherhoursnum(i) = Array.IndexOf(y, teacherhours(i)) + 1
         Next
     End Sub
 
-    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
+    ''' <summary>
+    ''' Button36 (自動Try40) runs the same with the clash repairs repeated 40 times.
+    ''' </summary>
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click, Button36.Click
         If Form4.Visible = True Then
             Form4.Close()
         End If
@@ -639,7 +647,7 @@ Partial Public Class Form1
             Form5.Close()
             Form6.Close()
             TopMost = False
-            自動4()
+            自動4(If(sender Is Button36, 40, 1))
             TeacherHoursProcess()
             TeacherPiecesHours()
             重複教師教科処理()
@@ -745,6 +753,51 @@ Partial Public Class Form1
             Form3.Left = 20
             Form3.TopMost = False
         End If
+    End Sub
+
+    Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
+        '初期処理
+        InputSurvey()
+        FirstProcess()
+    End Sub
+
+    Private Sub Button29_Click(sender As Object, e As EventArgs) Handles Button29.Click
+        '集計再計算
+        InputSurvey()
+        再計算処理()
+    End Sub
+
+    Private Sub Button35_Click(sender As Object, e As EventArgs) Handles Button35.Click
+        '入力check（Copywork の確認を貼付けなしで）
+        InputSurvey()
+        FirstProcess()
+        入力処理()
+        重複確認Form1()
+    End Sub
+
+    Dim temprange() As Integer    'temp1・temp2 に残した範囲（co1, ro1, co2, ro2）
+
+    Private Sub Button26_Click(sender As Object, e As EventArgs) Handles Button26.Click
+        '戻し
+        For r = temprange(1) To temprange(3)
+            For c = temprange(0) To temprange(2)
+                DataGridView1.Rows(r).Cells(c).Value = temp1(c, r)
+                cellsubject(c - 1, r - 1) = temp1(c, r)
+                cellcolor(c - 1, r - 1) = temp2(c, r)
+                DataGridView1.Rows(r).Cells(c).Style.ForeColor = If(temp2(c, r) = 3, Color.Red, Color.Black)
+            Next
+        Next
+        Button26.Hide()
+    End Sub
+
+    Private Sub Button33_Click(sender As Object, e As EventArgs) Handles Button33.Click
+        '閉じる
+        Close()
+    End Sub
+
+    Private Sub Form1_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
+        GroupBox1.Hide()
+        DataGridView1.ClearSelection()
     End Sub
 
 End Class

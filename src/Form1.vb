@@ -404,20 +404,118 @@ Partial Public Class Form1
         Next
     End Sub
 
-    ' 以下は issue 5 (Form1 core) が書くまでの空の本体。
+    ''' <summary>
+    ''' 一覧表の入力。グリッド（2-25行・2-36列）の教科を cellsubject に読み、cellvalue を作る。入力ミス
+    ''' 調査として、空でも×でもなく学級の教科（grade1-3）に無い教科のセルに色を付け、見つけたかを
+    ''' misscheck に残す。
+    ''' </summary>
     Public Sub InputSurvey()
+        Dim grades = {grade1, grade2, grade3}
+        misscheck = False
+        For r = 1 To 24
+            For c = 1 To 35
+                cellsubject(c, r) = DataGridView1.Rows(r + 1).Cells(c + 1).Value.ToString
+                Dim miss As Boolean = cellsubject(c, r) <> "" And cellsubject(c, r) <> "×"
+                For t = 1 To 28
+                    If cellsubject(c, r) = grades((r - 1) \ 8)((r - 1) Mod 8 + 1, t, 1) Then miss = False
+                Next
+                If miss Then
+                    DataGridView1.Rows(r + 1).Cells(c + 1).Style.BackColor = Color.Orange
+                    misscheck = True
+                ElseIf DataGridView1.Rows(r + 1).Cells(c + 1).Style.BackColor = Color.Orange Then
+                    DataGridView1.Rows(r + 1).Cells(c + 1).Style.BackColor = Color.Empty
+                End If
+            Next
+        Next
+        同教科処理()
     End Sub
+
+    ''' <summary>
+    ''' 同教科処理。重複の判定に使う cellvalue は cellsubject で、subjectorigin(k) の教科だけは
+    ''' subjectchange(k) とする（数T は 数）。
+    ''' </summary>
+    Private Sub 同教科処理()
+        For r = 1 To 24
+            For c = 1 To 35
+                cellvalue(c, r) = cellsubject(c, r)
+                For k = 1 To 12
+                    If cellsubject(c, r) = subjectorigin(k) Then cellvalue(c, r) = subjectchange(k)
+                Next
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' 入力ミスが無ければ misscheck1 を True にする。あれば知らせ、False のままにする。
+    ''' </summary>
     Private Sub 入力処理()
+        misscheck1 = Not misscheck
+        If misscheck Then
+            MessageBox.Show("入力ミスがあります。色の付いたセルを確認してください。", "入力ミス")
+        End If
     End Sub
+
     Private Sub 重複確認Form1()
+        Hyouji()
     End Sub
+
+    ''' <summary>
+    ''' cellteachersubject(時限, 教師) に、その時限にその教師が担当する学級と教科（"1-1数"）を並べる。
+    ''' </summary>
     Public Sub TeacherSubject()
+        For n = 1 To num
+            For t = 1 To 35
+                cellteachersubject(t, n) = ""
+                For d = 1 To 24
+                    If cellteach1(t, d) = teachername(n) Or cellteach2(t, d) = teachername(n) Then
+                        cellteachersubject(t, n) = cellteachersubject(t, n) & classname(d) & cellsubject(t, d)
+                    End If
+                Next
+            Next
+        Next
     End Sub
-    Private Sub 自動4()
+
+    ''' <summary>
+    ''' 自動。教師の重複を直す二つの処理を kaisu 回くり返し、表示し、保存する。
+    ''' </summary>
+    Private Sub 自動4(kaisu As Integer)
+        For i = 1 To kaisu
+            教師重複処理()
+            教師重複逆処理()
+        Next
+        Hyouji()
+        自動保存()
+        Button27.Show()
+        Button36.Show()
     End Sub
+
+    ''' <summary>
+    ''' 同じ時限に二つ以上の授業を持つ教師のセルを黄色にする。
+    ''' </summary>
     Private Sub 重複教師教科処理()
+        For n = 1 To num
+            For t = 1 To 35
+                If cellteacherpieses(t, n) > 1 Then
+                    For d = 1 To 24
+                        If cellteach1(t, d) = teachername(n) Or cellteach2(t, d) = teachername(n) Then
+                            DataGridView1.Rows(d + 1).Cells(t + 1).Style.BackColor = Color.Yellow
+                        End If
+                    Next
+                End If
+            Next
+        Next
     End Sub
+
+    ''' <summary>
+    ''' 呼込んだ教科から教室・教師・時数を作り直し、重複を表示する。
+    ''' </summary>
     Private Sub 再計算処理()
+        FirstProcess()
+        同教科処理()
+        TeacherSubject()
+        TeacherPiecesHours()
+        TeacherHoursProcess()
+        Hyouji()
     End Sub
 
 End Class

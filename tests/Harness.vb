@@ -76,6 +76,8 @@ Friend Module Harness
         Private ReadOnly timer As New System.Windows.Forms.Timer With {.Interval = 50}
         Private ReadOnly answers As Queue(Of DialogResult)
         Public ReadOnly Captions As New List(Of String)
+        ''' <summary>Names that a file dialog is given in turn, as a person types one and clicks Save or Open.</summary>
+        Public ReadOnly FileNames As New Queue(Of String)
 
         Public Sub New(ParamArray answers As DialogResult())
             Me.answers = New Queue(Of DialogResult)(answers)
@@ -87,7 +89,13 @@ Friend Module Harness
             For Each f In Application.OpenForms.Cast(Of Form)().ToList()
                 If f.Modal Then
                     Captions.Add(f.Text)
-                    f.DialogResult = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
+                    Dim box = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                    If box IsNot Nothing And FileNames.Count > 0 Then
+                        box.Text = Path.GetFullPath(FileNames.Dequeue())
+                        f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" Or b.Text = "Open").PerformClick()
+                    Else
+                        f.DialogResult = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
+                    End If
                 End If
             Next
         End Sub
