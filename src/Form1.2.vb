@@ -800,4 +800,48 @@ Partial Public Class Form1
         DataGridView1.ClearSelection()
     End Sub
 
+    ''' <summary>
+    ''' Shows f, or brings it back when it is already open, as Button14 does with Form4.
+    ''' </summary>
+    Private Sub フォーム表示(f As Form)
+        f.Show()
+        f.TopMost = True
+        f.WindowState = FormWindowState.Normal
+        f.TopMost = False
+    End Sub
+
+    Private Sub Button16_Click(sender As Object, e As EventArgs) Handles Button16.Click
+        フォーム表示(Form7)
+    End Sub
+
+    Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
+        フォーム表示(Form8)
+    End Sub
+
+    Private Sub Button22_Click(sender As Object, e As EventArgs) Handles Button22.Click
+        フォーム表示(Form9)
+    End Sub
+
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        フォーム表示(Form10)
+    End Sub
+
+    Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
+        フォーム表示(Form11)
+    End Sub
+
+    Private Sub Button21_Click(sender As Object, e As EventArgs) Handles Button21.Click
+        フォーム表示(Form12)
+    End Sub
+
+    Private Sub Button23_Click(sender As Object, e As EventArgs) Handles Button23.Click
+        フォーム表示(Form13)
+    End Sub
+
+    Private Sub Button27_Click(sender As Object, e As EventArgs) Handles Button27.Click
+        'Form14 は Form8 の表に書き込み、閉じるとき Form8 も閉じる
+        フォーム表示(Form8)
+        フォーム表示(Form14)
+    End Sub
+
 End Class

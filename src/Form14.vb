@@ -309,7 +309,7 @@ Public Class Form14
         ' row, so both cells belong to one class and sit in different slots. Because co2 must
         ' exceed 1, a single click after the reset to -1 below does nothing until a new
         ' double-click.
-        If Not co1 = co2 And ro1 = ro2 And co1 > 1 And co2 > 1 And ro1 > 1 And ro2 > 1 And co1 < 36 And ro1 < (Form1.num + 1) Then
+        If Not co1 = co2 And ro1 = ro2 And co1 > 1 And co2 > 1 And ro1 > 1 And ro2 > 1 And co1 < 36 And ro1 < 26 Then
             '縦座標の計算
             gtop1 = 85 + 18 * (ro1) - 100
             ' Boxes sit 100 px up and left of the cell, using the fixed row height 18 and a column
