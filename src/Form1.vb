@@ -255,24 +255,6 @@ Partial Public Class Form1
         DataGridView1.Rows(0).Cells(26).Value = "木"
         DataGridView1.Rows(0).Cells(33).Value = "金"
 
-        ' Rows 2-9, 10-17 and 18-25 hold grades 1-3. classname is indexed by grid row minus 1, so
-        ' it runs 1-24 and reads TextBox101 to TextBox124 on Form3.
-        For g = 1 To 8
-            DataGridView1.Rows(g + 1).Cells(1).Value = Form3.Controls("TextBox" & (100 + g).ToString).Text
-            classname(g) = Form3.Controls("TextBox" & (100 + g).ToString).Text
-        Next
-
-        For g = 1 To 8
-            DataGridView1.Rows(g + 9).Cells(1).Value = Form3.Controls("TextBox" & (108 + g).ToString).Text
-            classname(g + 8) = Form3.Controls("TextBox" & (108 + g).ToString).Text
-        Next
-
-        For g = 1 To 8
-            DataGridView1.Rows(g + 17).Cells(1).Value = Form3.Controls("TextBox" & (116 + g).ToString).Text
-            classname(g + 16) = Form3.Controls("TextBox" & (116 + g).ToString).Text
-        Next
-
-
         For i = 1 To 36 '中央化
             DataGridView1.Columns(i.ToString).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         Next
@@ -304,26 +286,8 @@ Partial Public Class Form1
         DataGridView1.Columns(1).ReadOnly = True
 
         'Form3の書込み
+        Form3反映()
         If Form3.yobiok Then
-            ' Teacher names are packed from index 1 in three groups in this order: num1 names,
-            ' then num2, then num3.
-            For i = 1 To Form3.num1  ' 国語教師
-                teachername(i) = Form3.Controls("TextBox" & (43 + i).ToString).Text
-            Next
-
-            For i = 1 To Form3.num2 ' 数学教師
-                teachername(i + Form3.num1) = Form3.Controls("TextBox" & (62 + i).ToString).Text
-            Next
-
-            For i = 1 To Form3.num3
-                teachername(i + Form3.num1 + Form3.num2) = Form3.Controls("TextBox" & (81 + i).ToString).Text
-            Next
-
-            ' Slots after the last named teacher up to num + 1 are marked "×". teachername holds
-            ' indexes up to 58, so num + 1 must not exceed 58.
-            For n = Form3.num1 + Form3.num2 + Form3.num3 + 1 To Form3.num + 1
-                teachername(n) = "×"
-            Next
             Form3.TopMost = False
         Else
             Form3.TopMost = True
@@ -331,6 +295,61 @@ Partial Public Class Form1
             Form3.TopMost = False
         End If
         ファイルformcheck()
+    End Sub
+
+    ''' <summary>
+    ''' Form3 の学級名・教員名とその数を取り込む。Form1_Load と Form3 の反映実行が呼ぶ。
+    ''' cnum1-cnum3 は学年ごとの × でない学級の数。
+    ''' </summary>
+    Public Sub Form3反映()
+        cnum1 = 0
+        cnum2 = 0
+        cnum3 = 0
+        ' Rows 2-9, 10-17 and 18-25 hold grades 1-3. classname is indexed by grid row minus 1, so
+        ' it runs 1-24 and reads TextBox101 to TextBox124 on Form3.
+        For g = 1 To 8
+            DataGridView1.Rows(g + 1).Cells(1).Value = Form3.Controls("TextBox" & (100 + g).ToString).Text
+            classname(g) = Form3.Controls("TextBox" & (100 + g).ToString).Text
+            If classname(g) <> "×" Then cnum1 += 1
+        Next
+
+        For g = 1 To 8
+            DataGridView1.Rows(g + 9).Cells(1).Value = Form3.Controls("TextBox" & (108 + g).ToString).Text
+            classname(g + 8) = Form3.Controls("TextBox" & (108 + g).ToString).Text
+            If classname(g + 8) <> "×" Then cnum2 += 1
+        Next
+
+        For g = 1 To 8
+            DataGridView1.Rows(g + 17).Cells(1).Value = Form3.Controls("TextBox" & (116 + g).ToString).Text
+            classname(g + 16) = Form3.Controls("TextBox" & (116 + g).ToString).Text
+            If classname(g + 16) <> "×" Then cnum3 += 1
+        Next
+        cnum = cnum1 + cnum2 + cnum3
+
+        Form3.教員数()
+        num = Form3.num
+        num1 = Form3.num1
+        num2 = Form3.num2
+        num3 = Form3.num3
+        ' Teacher names are packed from index 1 in three groups in this order: num1 names,
+        ' then num2, then num3.
+        For i = 1 To Form3.num1  ' 国語教師
+            teachername(i) = Form3.Controls("TextBox" & (43 + i).ToString).Text
+        Next
+
+        For i = 1 To Form3.num2 ' 数学教師
+            teachername(i + Form3.num1) = Form3.Controls("TextBox" & (62 + i).ToString).Text
+        Next
+
+        For i = 1 To Form3.num3
+            teachername(i + Form3.num1 + Form3.num2) = Form3.Controls("TextBox" & (81 + i).ToString).Text
+        Next
+
+        ' Slots after the last named teacher up to num + 1 are marked "×". teachername holds
+        ' indexes up to 58, so num + 1 must not exceed 58.
+        For n = Form3.num1 + Form3.num2 + Form3.num3 + 1 To Form3.num + 1
+            teachername(n) = "×"
+        Next
     End Sub
 
     Private Sub DataGridView1_CellMouseDown(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DataGridView1.CellMouseDown

@@ -40,7 +40,7 @@ Partial Public Class Form3
         Dim filePath As String
         ' GetFullPath resolves against the current working directory, so the file is looked up
         ' relative to that directory rather than the program folder.
-        filePath = System.IO.Path.GetFullPath(".\data\basicdata.txt")
+        filePath = System.IO.Path.GetFullPath(".\Data\basicdata.txt")
 
         Dim openFileDialog1 As New OpenFileDialog
 
@@ -190,13 +190,17 @@ Partial Public Class Form3
         End Try
     End Sub
 
-    Private Sub Button20_Click(sender As Object, e As EventArgs)
+    Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        BasicdataRead()
+    End Sub
+
+    Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
         Dim streamReader As System.IO.StreamReader
         streamReader = Nothing
 
         'CSVファイルを開く
         Dim initialDirectory As String
-        initialDirectory = System.IO.Path.GetFullPath(".\data\")
+        initialDirectory = System.IO.Path.GetFullPath(".\Data\")
 
         Dim openFileDialog1 As New OpenFileDialog
 
@@ -344,7 +348,7 @@ Partial Public Class Form3
             End If
         End Try
     End Sub
-    Private Sub Button21_Click(sender As Object, e As EventArgs)
+    Private Sub Button21_Click(sender As Object, e As EventArgs) Handles Button21.Click
         Dim StpathN As String = System.IO.Path.GetFullPath(".\Data\basicdata.txt")
         Dim StpathN1 As String = System.IO.Path.GetFullPath(".\Data\basicdatabackup.txt")
         ' File.Copy without an overwrite flag throws when the target exists, so the old backup is
@@ -369,7 +373,7 @@ Partial Public Class Form3
 
         'CSVファイルを開(作成)する
         Dim initialDirectory As String
-        initialDirectory = System.IO.Path.GetFullPath(".\data\")
+        initialDirectory = System.IO.Path.GetFullPath(".\Data\")
 
         Dim saveFileDialog1 As New SaveFileDialog
 
@@ -461,12 +465,43 @@ Partial Public Class Form3
         End If
     End Sub
 
-    ' 以下は issue 3 (Form3 settings) が書くまでの仮の宣言と空の本体。
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Form1.Form3反映()
+    End Sub
+
+    ' 1年部・2年部・3年部（TextBox44–62, 63–81, 82–100、上から詰めて入れる）の教員名の数と、その合計。
     Public num As Integer
     Public num1 As Integer
     Public num2 As Integer
     Public num3 As Integer
+
+    Public Sub 教員数()
+        num1 = 0
+        num2 = 0
+        num3 = 0
+        For i = 1 To 19
+            If Controls("TextBox" & (43 + i).ToString).Text <> "" Then num1 += 1
+            If Controls("TextBox" & (62 + i).ToString).Text <> "" Then num2 += 1
+            If Controls("TextBox" & (81 + i).ToString).Text <> "" Then num3 += 1
+        Next
+        num = num1 + num2 + num3
+    End Sub
+
+    ''' <summary>
+    ''' 1年・2年・3年の年間時数（TextBox222–235, 237–250, 252–265）の合計を TextBox236, 251, 266 に出す。
+    ''' 数でない欄は 0 と数える。
+    ''' </summary>
     Private Sub 年間時数表()
+        ' InitializeComponent sets these boxes before it adds them to Controls.
+        If Controls("TextBox266") Is Nothing Then Exit Sub
+        For Each c In {222, 237, 252}
+            Dim sum As Integer = 0
+            For i = c To c + 13
+                Dim v As Integer
+                If Integer.TryParse(Controls("TextBox" & i.ToString).Text, v) Then sum += v
+            Next
+            Controls("TextBox" & (c + 14).ToString).Text = sum.ToString
+        Next
     End Sub
 
 End Class

@@ -4,7 +4,9 @@ Public Class StartTests
     Public Sub J01_StartOpensTimetableWithClassesAndDataFolders()
         Ui(Sub()
                Dim f1 = Forms.Form1
-               f1.Show()
+               Using d As New Dialogs() ' 呼込できませんでした。: no Data/basicdata.txt
+                   f1.Show()
+               End Using
                Dim g = f1.DataGridView1
                Assert.Equal("月", g.Rows(0).Cells(5).Value)
                Assert.Equal("金", g.Rows(0).Cells(33).Value)
