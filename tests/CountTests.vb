@@ -7,8 +7,7 @@ Public Class CountTests
     ''' (集計再計算) so that cellsubject and cellvalue hold them.
     ''' </summary>
     Friend Shared Function StartWithTimetable() As Global.VBjikanwari4.Form1
-        Dim f1 = Forms.Form1
-        f1.Show()
+        Dim f1 = StartProgram()
         For c = 1 To 35
             f1.DataGridView1.Rows(2).Cells(c + 1).Value = If(c = 1, "数T", If(c <= 3, "数", "理"))
         Next
@@ -43,17 +42,17 @@ Public Class CountTests
                Dim f16 = OpenForm16()
                Using d As New Dialogs()
                    Dim g = f16.DataGridView1
-                   ' 数 is subject 3 (column 4), 理 subject 4, 数T subject 15 (column 17); 16 is the total.
-                   Assert.Equal({"2", "32", "34", "1"}, {4, 5, 16, 17}.Select(Function(c) CStr(g.Rows(2).Cells(c).Value)))
+                   ' 数 is subject 3 (column 4; 数T counts as 数 too), 理 subject 4, 数T subject 15 (column 17); 16 is the total.
+                   Assert.Equal({"3", "32", "35", "1"}, {4, 5, 16, 17}.Select(Function(c) CStr(g.Rows(2).Cells(c).Value)))
                    Assert.Equal("×", g.Rows(25).Cells(1).Value)
                    f16.TextBox1.Text = "2"
                    f16.Button1.PerformClick()
-                   Assert.Equal("2", Saved(2, 3, 1))
-                   Assert.Equal("34", Saved(2, 15, 1))
+                   Assert.Equal("3", Saved(2, 3, 1))
+                   Assert.Equal("35", Saved(2, 15, 1))
                    Assert.Equal("0", Saved(1, 3, 1))
                    f16.Button2.PerformClick()
                    Assert.Equal("2週までの合計データ", f16.Label3.Text)
-                   Assert.Equal("2", CStr(g.Rows(2).Cells(4).Value))
+                   Assert.Equal("3", CStr(g.Rows(2).Cells(4).Value))
                    f16.TextBox2.Text = "1"
                    f16.Button4.PerformClick()
                    Assert.Equal("0", CStr(g.Rows(2).Cells(4).Value))
@@ -102,7 +101,7 @@ Public Class CountTests
                    Assert.Equal("3", f16.TextBox1.Text)
                    Assert.Equal("3週までの累計数表示", f16.Button2.Text)
                    f16.Button1.PerformClick()
-                   Assert.Equal("2", Saved(3, 3, 1))
+                   Assert.Equal("3", Saved(3, 3, 1))
                    f16.Button2.PerformClick()
                    f16.TextBox2.Text = "51"
                    f16.Button4.PerformClick()

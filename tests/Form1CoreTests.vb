@@ -11,8 +11,7 @@ Friend Module Form1Fixture
     Private ReadOnly Week As String() = {"国数英道,数英国,英数国,国英数,数国英", "国英×道,英国数,数英,英数,国英数"}
 
     Friend Function Start() As VBjikanwari4.Form1
-        Dim f1 = Forms.Form1
-        f1.Show()
+        Dim f1 = StartProgram()
         Dim names = {"A", "B", "C", "D", "E"}
         For n = 1 To 5
             f1.teachername(n) = names(n - 1)

@@ -27,7 +27,7 @@ Public Class GradeTableTests
     <Fact>
     Public Sub J05_Form4FilledFromPaletteSavedAndLoadedMinimizedAtRestart()
         Ui(Sub()
-               Forms.Form1.Show()
+               StartProgram()
                Forms.Form4.Close()
                Forms.Form1.Button14.PerformClick()
                Dim f4 = Forms.Form4, g = f4.DataGridView1
@@ -74,7 +74,7 @@ Public Class GradeTableTests
                Assert.True(Forms.Form1.yobiokf4)
 
                CloseAll()
-               Forms.Form1.Show()
+               StartProgram()
                ' Form1_Load minimizes a form whose yobiok is set (Xvfb has no window manager to show it).
                Assert.True(Forms.Form4.yobiok And Not Forms.Form5.yobiok)
                Assert.Equal("T", Forms.Form4.DataGridView1.Rows(2).Cells(5).Value)
@@ -86,7 +86,7 @@ Public Class GradeTableTests
     Public Sub 空白確認_BlankCellSaysSoAndLeavesGrade2Until115Reloads()
         Ui(Sub()
                WriteData("Data/grade2-base.txt", GradeFile())
-               Forms.Form1.Show()
+               StartProgram()
                Forms.Form5.Close()
                Forms.Form1.Button18.PerformClick()
                Dim f5 = Forms.Form5, g = f5.DataGridView1
@@ -117,7 +117,7 @@ Public Class GradeTableTests
                WriteData("Data/grade1-base.txt", GradeFile())
                WriteData("Data/grade2-base.txt", GradeFile())
                WriteData("Data/grade3-base.txt", GradeFile(blank:=True))
-               Forms.Form1.Show()
+               StartProgram()
                Assert.True(Forms.Form5.yobiok)
                Forms.Form6.Close()
                Forms.Form1.Button19.PerformClick()

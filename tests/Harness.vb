@@ -60,6 +60,17 @@ Friend Module Harness
         Next
     End Sub
 
+    ''' <summary>
+    ''' Starts the program as it starts itself; on a new machine (no Data/basicdata.txt) Form3
+    ''' says 呼込できませんでした。, which is answered.
+    ''' </summary>
+    Friend Function StartProgram() As Global.VBjikanwari4.Form1
+        Using New Dialogs()
+            Forms.Form1.Show()
+        End Using
+        Return Forms.Form1
+    End Function
+
     ''' <summary>Writes a file under the working folder, as the program's data files are.</summary>
     Friend Sub WriteData(relative As String, text As String)
         Dim p = Path.Combine(Directory.GetCurrentDirectory(), relative.Replace("\", "/"))
