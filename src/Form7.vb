@@ -264,7 +264,7 @@ Public Class Form7
         Dim nowText As String = Now.ToString("yyyy/MM/dd HH:mm:ss")
         'StreamWriter の宣言
         Dim writer As System.IO.StreamWriter = Nothing
-        Dim dirPath = Path.GetFullPath(".\data\AbsenceData\")
+        Dim dirPath = Path.GetFullPath(".\Data\AbsenceData\")
 
         Dim saveFileDialog As SaveFileDialog = New SaveFileDialog()
 
@@ -337,7 +337,7 @@ Public Class Form7
         Next
 
         Dim reader As System.IO.StreamReader = Nothing
-        Dim dirPath = Path.GetFullPath(".\data\AbsenceData\")
+        Dim dirPath = Path.GetFullPath(".\Data\AbsenceData\")
 
         Dim openFileDialog As OpenFileDialog = New OpenFileDialog
         ' ファイルを開く初期のディレクトリの設定
