@@ -13,6 +13,7 @@ Public Class Form19
         g.FillRectangle(Brushes.White, 0, 0, pic.Width, pic.Height)
         g.DrawImage(bmp, -(grid.Columns(0).Width + grid.Columns(0).DividerWidth), top - grid.ColumnHeadersHeight)
         g.Dispose()
+        bmp.Dispose()
         Return pic
     End Function
 

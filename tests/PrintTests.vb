@@ -1,25 +1,98 @@
+''' <summary>
+''' VB印刷 (Form1 Button34) after the automatic run on the school of Form1Fixture: Form18 with Form19
+''' and Form25, Form29, Form26 with Form21, Form16 with Form28, and the page, Form31.
+''' </summary>
 Public Class PrintTests
 
-    ''' <summary>Starts the program and fills the timetable as a run leaves it.</summary>
-    Private Shared Function Start() As Global.VBjikanwari4.Form1
-        Dim f1 = Forms.Form1
-        f1.Show()
-        Dim subj = {"国", "数", "英", "理", "社", "音", "体"}
-        For j = 1 To 24
-            For k = 1 To 35
-                f1.cellsubject(k, j) = If(f1.classname(j) = "×", "", subj((k + j) Mod 7))
-                f1.cellvalue(k, j) = f1.cellsubject(k, j)
-            Next
-        Next
-        f1.cnum1 = 7 : f1.cnum2 = 6 : f1.cnum3 = 7 : f1.cnum = 20
+    ''' <summary>Starts the program, runs 自動 and opens the print forms with VB印刷.</summary>
+    Private Shared Function OpenPrint() As VBjikanwari4.Form1
+        Dim f1 = Start()
+        f1.Button10.PerformClick()
+        Using New Dialogs()
+            f1.Button34.PerformClick()
+        End Using
         Return f1
     End Function
+
+    ''' <summary>Whether any pixel of area (x, y, w, h) of Form31, doubled on its canvas, is not white.</summary>
+    Private Shared Function Drawn(x As Integer, y As Integer, w As Integer, h As Integer) As Boolean
+        Dim c = Forms.Form31.canvas
+        For px = x * 2 To (x + w) * 2 - 1 Step 3
+            For py = y * 2 To (y + h) * 2 - 1 Step 3
+                If c.GetPixel(px, py).ToArgb() <> Color.White.ToArgb() Then Return True
+            Next
+        Next
+        Return False
+    End Function
+
+    <Fact>
+    Public Sub J16_VB印刷_LaysThePicturesOutAndPrintsThePage()
+        Ui(Sub()
+               Dim f1 = OpenPrint()
+               Dim f18 = Forms.Form18, f19 = Forms.Form19, f25 = Forms.Form25, f31 = Forms.Form31
+               Dim g = f18.DataGridView1
+               Assert.Equal({"1週", f1.atai6 & "月", "1日", "(月)", "2日"}, {1, 2, 3, 4, 9}.Select(Function(c) g.Rows(1).Cells(c).Value))
+               Assert.Equal({"1-1", f1.cellsubject(1, 1)}, {g.Rows(3).Cells(1).Value, g.Rows(3).Cells(2).Value})
+               Assert.Equal(g.Width, f19.PictureBox1.Image.Width)
+               Assert.Equal({"A", f1.cellteachersubject(1, 1)}, {Forms.Form29.DataGridView1.Rows(2).Cells(1).Value, Forms.Form29.DataGridView1.Rows(2).Cells(2).Value})
+               Assert.Equal(Forms.Form26.DataGridView1.Height, Forms.Form21.PictureBox1.Image.Height)
+               Assert.Equal(Forms.Form16.DataGridView1.Height + f1.atai3 + f1.atai4, Forms.Form28.PictureBox1.Image.Height)
+
+               f19.Button1.PerformClick()
+               For m = 2 To 5
+                   f25.TextBox1.Text = m.ToString
+                   f25.ComboBox1.SelectedIndex = m Mod 4
+                   f25.Button1.PerformClick()
+                   Assert.Equal(m Mod 4 + 1, f1.mode)
+                   Assert.Equal(m & "週", g.Rows(1).Cells(1).Value)
+                   Assert.Equal(If(m Mod 2 = 0, 37, 32), g.Columns.Count)
+                   Assert.Equal(g.Height, f19.PictureBox1.Image.Height)
+               Next
+
+               Dim red As New Bitmap(40, 20)
+               Graphics.FromImage(red).Clear(Color.Red)
+               red.Save("Data/PrintImageData/image01.jpeg", Imaging.ImageFormat.Jpeg)
+               For Each b In {f31.Button1, f31.Button2, f31.Button4, f31.Button5, f31.Button7, f31.Button8, f31.Button10, f31.Button11}
+                   b.PerformClick()
+               Next
+               Assert.True(Drawn(0, 20, 1100, 450) And Drawn(0, 470, 1100, 480) And Drawn(1100, 20, 250, 450) And Drawn(1100, 490, 250, 350))
+               Using d As New Dialogs(DialogResult.Yes)
+                   f31.Button15.PerformClick()
+                   Assert.Equal(2, d.Captions.Count)
+               End Using
+
+               f31.Button3.PerformClick()
+               Assert.False(Drawn(0, 20, 1100, 450))
+               Assert.Equal(Color.White.ToArgb(), f31.canvas.GetPixel(200, 20).ToArgb())
+               f19.Button9.PerformClick()
+               Assert.True(Drawn(0, 20, 1100, 450))
+               Assert.True(f31.canvas.GetPixel(200, 20).R > 200 And f31.canvas.GetPixel(200, 20).G < 80)
+
+               ' Printing needs a printer (README): without one the page's margins cannot be read.
+               If Printing.PrinterSettings.InstalledPrinters.Count = 0 Then
+                   Assert.Throws(Of Printing.InvalidPrinterException)(Sub() f31.Button28.PerformClick())
+               Else
+                   Using d As New Dialogs()
+                       f31.Button28.PerformClick()
+                       Assert.Equal({"Print", "Page Setup"}, d.Captions)
+                   End Using
+               End If
+
+               f31.TextBox1.Text = "7"
+               f31.Close()
+               Assert.False(f19.Button9.Visible)
+               Using New Dialogs()
+                   f1.Button34.PerformClick()
+               End Using
+               Assert.Equal("7", Forms.Form31.TextBox1.Text)
+               Assert.True(f19.Button9.Visible)
+           End Sub)
+    End Sub
 
     <Fact>
     Public Sub ミス確認_BoxNotANumber_ChangesNothing()
         Ui(Sub()
-               Dim f1 = Start()
-               Forms.Form18.Show()
+               Dim f1 = OpenPrint()
                Forms.Form19.Button1.PerformClick()
                Dim f25 = Forms.Form25
                f25.TextBox1.Text = "5"
@@ -30,8 +103,7 @@ Public Class PrintTests
                    Assert.Equal(1, d.Captions.Count)
                End Using
                Assert.False(Forms.Form18.handan)
-               Assert.Equal(1, f1.atai1)
-               Assert.Equal(1, f1.mode)
+               Assert.Equal({1, 10, 1}, {f1.atai1, f1.atai4, f1.mode})
                Assert.Equal("1週", Forms.Form18.DataGridView1.Rows(1).Cells(1).Value)
            End Sub)
     End Sub
@@ -42,93 +114,21 @@ Public Class PrintTests
                Dim f1 = Start()
                f1.atai5 = 2028
                f1.atai6 = 2
-               f1.atai2 = 27
-               Forms.Form18.Show()
+               Using New Dialogs()
+                   f1.Button34.PerformClick()
+               End Using
                Dim g = Forms.Form18.DataGridView1
                Dim days = Function(cols As Integer()) String.Join(",", cols.Select(Function(c) g.Rows(1).Cells(c).Value))
+               Forms.Form19.Button1.PerformClick()
+               Dim f25 = Forms.Form25
+               f25.TextBox2.Text = "27"
+               f25.Button1.PerformClick()
                Assert.Equal("2月", g.Rows(1).Cells(2).Value)
                Assert.Equal("27日,28日,29日,1日,2日", days({3, 9, 16, 23, 30}))
                Forms.Form18.TextBox5.Text = "2027"
-               Forms.Form19.Button1.PerformClick()
-               Forms.Form25.ComboBox1.SelectedIndex = 1
-               Forms.Form25.Button1.PerformClick()
+               f25.ComboBox1.SelectedIndex = 1
+               f25.Button1.PerformClick()
                Assert.Equal("27日,28日,1日,2日,3日", days({3, 8, 14, 20, 26}))
-           End Sub)
-    End Sub
-
-    ''' <summary>Confirms each modal window with its accept button, as a person confirms a file dialog, or with OK.</summary>
-    Private Class Accept
-        Implements IDisposable
-        Private ReadOnly timer As New System.Windows.Forms.Timer With {.Interval = 500}
-        Public Sub New()
-            AddHandler timer.Tick, AddressOf Tick
-            timer.Start()
-        End Sub
-        Private Sub Tick(sender As Object, e As EventArgs)
-            For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                Console.WriteLine("tick " & f.Text & " " & (f.AcceptButton Is Nothing))
-                Try
-                If f.AcceptButton Is Nothing Then f.DialogResult = DialogResult.OK Else f.AcceptButton.PerformClick()
-                Catch ex As Exception
-                    Console.WriteLine(ex)
-                End Try
-                Console.WriteLine("after")
-            Next
-        End Sub
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-        End Sub
-    End Class
-
-    <Fact>
-    Public Sub J16_VB印刷_LaysThePicturesOutAndPrintsThePage()
-        Ui(Sub()
-               Dim f1 = Start()
-               f1.num = 2 : f1.num1 = 1 : f1.num2 = 1
-               f1.teachername(1) = "佐藤" : f1.teachername(2) = "鈴木"
-               f1.cellteachersubject(1, 1) = "1-1国"
-               Dim red As New Bitmap(40, 20)
-               Graphics.FromImage(red).Clear(Color.Red)
-               red.Save("Data/PrintImageData/image01.jpeg", Imaging.ImageFormat.Jpeg)
-               Using d As New Dialogs()
-                   f1.Button34.PerformClick()
-               End Using
-               Console.WriteLine("M1")
-               Dim f18 = Forms.Form18, f19 = Forms.Form19, f25 = Forms.Form25, f31 = Forms.Form31
-               Assert.Equal(f1.atai6 & "月", f18.DataGridView1.Rows(1).Cells(2).Value)
-               Assert.Equal("2日", f18.DataGridView1.Rows(1).Cells(9).Value)
-               Assert.Equal(f18.DataGridView1.Width, f19.PictureBox1.Image.Width)
-               Assert.Equal("1-1国", Forms.Form29.DataGridView1.Rows(2).Cells(2).Value)
-               f19.Button1.PerformClick()
-               For m = 2 To 5
-                   f25.TextBox1.Text = m.ToString
-                   f25.ComboBox1.SelectedIndex = m Mod 4
-                   f25.Button1.PerformClick()
-                   Assert.Equal(m Mod 4 + 1, f1.mode)
-                   Assert.Equal(m & "週", f18.DataGridView1.Rows(1).Cells(1).Value)
-                   Assert.Equal(If(m Mod 2 = 0, 37, 32), f18.DataGridView1.Columns.Count)
-                   Assert.Equal(f18.DataGridView1.Height, f19.PictureBox1.Image.Height)
-               Next
-               Console.WriteLine("M2")
-               For Each b In {f31.Button1, f31.Button2, f31.Button4, f31.Button5, f31.Button7, f31.Button8, f31.Button10, f31.Button11}
-                   b.PerformClick()
-               Next
-               Console.WriteLine("M3")
-               Using d As New Dialogs(DialogResult.Yes)
-                   f31.Button15.PerformClick()
-               End Using
-               Console.WriteLine("M4 " & Clipboard.ContainsImage())
-               f31.TextBox17.Text = "page.jpeg"
-               Using a As New Accept()
-                   f31.Button13.PerformClick()
-               End Using
-               Using a As New Accept()
-                   f31.Button17.PerformClick()
-               End Using
-               Console.WriteLine("M6")
-               Console.WriteLine("M5 " & File.Exists("Data/PrintImageData/page.jpeg"))
-               f31.canvas.Save("/tmp/w8_canvas.png")
-               f31.PictureBox1.Image.Save("/tmp/w8_preview.png")
            End Sub)
     End Sub
 
