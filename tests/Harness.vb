@@ -58,6 +58,9 @@ Friend Module Harness
             Dim inst = TryCast(fi.GetValue(Forms()), Form)
             If inst IsNot Nothing Then inst.Dispose()
         Next
+        ' libgdiplus is not safe across threads: finalize the test's drawing objects while the UI thread waits.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
     ''' <summary>

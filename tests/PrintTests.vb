@@ -50,7 +50,9 @@ Public Class PrintTests
                Next
 
                Dim red As New Bitmap(40, 20)
-               Graphics.FromImage(red).Clear(Color.Red)
+               Using gr = Graphics.FromImage(red)
+                   gr.Clear(Color.Red)
+               End Using
                red.Save("Data/PrintImageData/image01.jpeg", Imaging.ImageFormat.Jpeg)
                For Each b In {f31.Button1, f31.Button2, f31.Button4, f31.Button5, f31.Button7, f31.Button8, f31.Button10, f31.Button11}
                    b.PerformClick()
