@@ -322,8 +322,7 @@ Partial Public Class Form1
         fd.FileName = S & name
         fd.InitialDirectory = S
         fd.Title = "開くExcelファイルを選択してください"
-        If fd.ShowDialog() = DialogResult.OK Then
-        End If
+        fd.ShowDialog()
         If Not System.IO.File.Exists(fd.FileName) Then
             MessageBox.Show("ファイルが見つかりません: " & fd.FileName)
             xlApp.Quit()
