@@ -70,10 +70,9 @@ Partial Public Class Form1
                                         ' is not marked "×".
                                         If cellvalue((g - 1) * 7 + NOWG, i) <> cellvalue((i2 - 1) * 7 + k2, i) And cellcolor((i2 - 1) * 7 + k2, i) <> 3 And cellabsence((i2 - 1) * 7 + k2, a1) <> "×" And cellvalue((i2 - 1) * 7 + k2, i) <> "×" And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(2) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(1) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(3) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(4) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(5) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(6) And cellabsence((g - 1) * 7 + NOWG, a3) <> "×" Then
                                             Dim a4 As Integer = 0
-                                            ' The a4 test below sits inside this loop, so it runs
-                                            ' once per zk on the count gathered so far. The kzt
-                                            ' scans repeat on every zk and add the same amount
-                                            ' each time.
+                                            ' The a4 test follows this loop, so it sees the whole
+                                            ' day's count. The kzt scans repeat on every zk and add
+                                            ' the same amount each time.
                                             For zk = 1 To 7 Step 1
                                                 If cellvalue((i2 - 1) * 7 + k2, i) = cellvalue((g - 1) * 7 + zk, i) Then
                                                     a4 += 1
@@ -97,15 +96,15 @@ Partial Public Class Form1
                                                         a4 += 1
                                                     End If
                                                 Next
-
-                                                If a4 = 0 And cellcolor((i2 - 1) * 7 + k2, i) <> 3 Then
-                                                    ' Passes the clashing slot row, column i and the
-                                                    ' target slot row.
-                                                    Changetwo((g - 1) * 7 + NOWG, i, (i2 - 1) * 7 + k2)
-                                                    a = 1
-                                                    Exit For
-                                                End If
                                             Next
+
+                                            If a4 = 0 And cellcolor((i2 - 1) * 7 + k2, i) <> 3 Then
+                                                ' Passes the clashing slot row, column i and the
+                                                ' target slot row.
+                                                Changetwo((g - 1) * 7 + NOWG, i, (i2 - 1) * 7 + k2)
+                                                a = 1
+                                                Exit For
+                                            End If
                                         End If
 
                                     Next
@@ -174,13 +173,13 @@ Partial Public Class Form1
                                                         a4 += 1
                                                     End If
                                                 Next
-
-                                                If a4 = 0 And cellcolor((i2 - 1) * 7 + k2, i) <> 3 Then
-                                                    Changetwo((g - 1) * 7 + NOWG, i, (i2 - 1) * 7 + k2)
-                                                    a = 1
-                                                    Exit For
-                                                End If
                                             Next
+
+                                            If a4 = 0 And cellcolor((i2 - 1) * 7 + k2, i) <> 3 Then
+                                                Changetwo((g - 1) * 7 + NOWG, i, (i2 - 1) * 7 + k2)
+                                                a = 1
+                                                Exit For
+                                            End If
                                         End If
 
                                     Next
@@ -251,13 +250,13 @@ Partial Public Class Form1
                                                         a4 += 1
                                                     End If
                                                 Next
-
-                                                If a4 = 0 And cellcolor((i2 - 1) * 7 + k2, i) <> 3 Then
-                                                    Changetwo((g - 1) * 7 + NOWG, i, (i2 - 1) * 7 + k2)
-                                                    a = 1
-                                                    Exit For
-                                                End If
                                             Next
+
+                                            If a4 = 0 And cellcolor((i2 - 1) * 7 + k2, i) <> 3 Then
+                                                Changetwo((g - 1) * 7 + NOWG, i, (i2 - 1) * 7 + k2)
+                                                a = 1
+                                                Exit For
+                                            End If
                                         End If
 
                                     Next

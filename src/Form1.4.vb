@@ -90,7 +90,7 @@ Partial Public Class Form1
 
                                         tanni2 = 0
                                         For jthu = 1 To num
-                                            If cellteach1((kA - 1) * 7 + retu, jj) = teachername(jthu) Then
+                                            If cellteach1((A2a - 1) * 7 + c2, jj) = teachername(jthu) Then
                                                 tanni2 = jthu
                                                 Exit For
                                             End If
@@ -98,13 +98,13 @@ Partial Public Class Form1
 
                                         ' The candidate must hold a different lesson, must not
                                         ' have colour 3 and must not hold "×" or a fixed value
-                                        ' from bcontd. The moving teacher must also have no "×"
-                                        ' absence mark in either the clashing row or the candidate
-                                        ' row.
-                                        If cellvalue((kA - 1) * 7 + retu, jj) <> (cellvalue((A2a - 1) * 7 + c2, jj)) And cellcolor((A2a - 1) * 7 + c2, jj) <> 3 And cellabsence((A2a - 1) * 7 + c2, tanni1) <> ("×") And cellvalue((A2a - 1) * 7 + c2, jj) <> ("×") And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(2)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(1)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(3)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(4)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(5)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(6)) And cellabsence((kA - 1) * 7 + retu, tanni1) <> ("×") Then
-                                            ' A1a counts reasons to reject the candidate. It only
-                                            ' ever grows, so after the first match no swap follows
-                                            ' for this candidate.
+                                        ' from bcontd. The moving teacher must have no "×" absence
+                                        ' mark at the candidate's row, nor the candidate's teacher
+                                        ' (tanni2) at the clashing row.
+                                        If cellvalue((kA - 1) * 7 + retu, jj) <> (cellvalue((A2a - 1) * 7 + c2, jj)) And cellcolor((A2a - 1) * 7 + c2, jj) <> 3 And cellabsence((A2a - 1) * 7 + c2, tanni1) <> ("×") And cellvalue((A2a - 1) * 7 + c2, jj) <> ("×") And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(2)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(1)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(3)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(4)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(5)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(6)) And cellabsence((kA - 1) * 7 + retu, tanni2) <> ("×") Then
+                                            ' A1a counts reasons to reject the candidate over the
+                                            ' clashing group's seven periods; the swap follows only
+                                            ' when none is found.
                                             A1a = 0
                                             k = 7
                                             Do
@@ -127,16 +127,16 @@ Partial Public Class Form1
                                                 For s = 1 To 24
                                                     If cellteach1((kA - 1) * 7 + retu, s) = cellteach2((A2a - 1) * 7 + c2, jj) Then A1a = A1a + 1
                                                 Next s
-                                                If A1a = 0 And cellcolor((A2a - 1) * 7 + c2, jj) <> 3 Then
-                                                    ' Changetwo is given the clashing row, the shared
-                                                    ' period jj and the candidate row, so both cells
-                                                    ' stay in the same period.
-                                                    Changetwo((kA - 1) * 7 + (retu), jj, (A2a - 1) * 7 + c2)
-                                                    tanni = 1
-                                                    Exit Do
-                                                End If
                                                 k = k - 1
                                             Loop Until k < 1
+                                            If A1a = 0 And cellcolor((A2a - 1) * 7 + c2, jj) <> 3 Then
+                                                ' Changetwo is given the clashing row, the shared
+                                                ' period jj and the candidate row, so both cells
+                                                ' stay in the same period.
+                                                Changetwo((kA - 1) * 7 + (retu), jj, (A2a - 1) * 7 + c2)
+                                                tanni = 1
+                                                Exit Do
+                                            End If
                                         End If
                                         c2 = c2 - 1
                                     Loop Until c2 < 1
@@ -192,13 +192,13 @@ Partial Public Class Form1
 
                                         tanni2 = 0
                                         For jthu = 1 To num
-                                            If cellteach1((kA - 1) * 7 + retu, jj) = teachername(jthu) Then
+                                            If cellteach1((A2a - 1) * 7 + c2, jj) = teachername(jthu) Then
                                                 tanni2 = jthu
                                                 Exit For
                                             End If
                                         Next
 
-                                        If cellvalue((kA - 1) * 7 + retu, jj) <> (cellvalue((A2a - 1) * 7 + c2, jj)) And cellcolor((A2a - 1) * 7 + c2, jj) <> 3 And cellabsence((A2a - 1) * 7 + c2, tanni1) <> ("×") And cellvalue((A2a - 1) * 7 + c2, jj) <> ("×") And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(2)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(1)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(3)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(4)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(5)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(6)) And cellabsence((kA - 1) * 7 + retu, tanni1) <> ("×") Then
+                                        If cellvalue((kA - 1) * 7 + retu, jj) <> (cellvalue((A2a - 1) * 7 + c2, jj)) And cellcolor((A2a - 1) * 7 + c2, jj) <> 3 And cellabsence((A2a - 1) * 7 + c2, tanni1) <> ("×") And cellvalue((A2a - 1) * 7 + c2, jj) <> ("×") And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(2)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(1)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(3)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(4)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(5)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(6)) And cellabsence((kA - 1) * 7 + retu, tanni2) <> ("×") Then
                                             A1a = 0
                                             k = 7
                                             Do
@@ -212,13 +212,13 @@ Partial Public Class Form1
                                                 For s = 1 To 24
                                                     If cellteach1((kA - 1) * 7 + retu, s) = cellteach2((A2a - 1) * 7 + c2, jj) Then A1a = A1a + 1
                                                 Next s
-                                                If A1a = 0 And cellcolor((A2a - 1) * 7 + c2, jj) <> 3 Then
-                                                    Changetwo((kA - 1) * 7 + (retu), jj, (A2a - 1) * 7 + c2)
-                                                    tanni = 1
-                                                    Exit Do
-                                                End If
                                                 k = k - 1
                                             Loop Until k < 1
+                                            If A1a = 0 And cellcolor((A2a - 1) * 7 + c2, jj) <> 3 Then
+                                                Changetwo((kA - 1) * 7 + (retu), jj, (A2a - 1) * 7 + c2)
+                                                tanni = 1
+                                                Exit Do
+                                            End If
                                         End If
                                         c2 = c2 - 1
                                     Loop Until c2 < 1
@@ -274,13 +274,13 @@ Partial Public Class Form1
 
                                         tanni2 = 0
                                         For jthu = 1 To num
-                                            If cellteach1((kA - 1) * 7 + retu, jj) = teachername(jthu) Then
+                                            If cellteach1((A2a - 1) * 7 + c2, jj) = teachername(jthu) Then
                                                 tanni2 = jthu
                                                 Exit For
                                             End If
                                         Next
 
-                                        If cellvalue((kA - 1) * 7 + retu, jj) <> (cellvalue((A2a - 1) * 7 + c2, jj)) And cellcolor((A2a - 1) * 7 + c2, jj) <> 3 And cellabsence((A2a - 1) * 7 + c2, tanni1) <> ("×") And cellvalue((A2a - 1) * 7 + c2, jj) <> ("×") And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(2)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(1)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(3)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(4)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(5)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(6)) And cellabsence((kA - 1) * 7 + retu, tanni1) <> ("×") Then
+                                        If cellvalue((kA - 1) * 7 + retu, jj) <> (cellvalue((A2a - 1) * 7 + c2, jj)) And cellcolor((A2a - 1) * 7 + c2, jj) <> 3 And cellabsence((A2a - 1) * 7 + c2, tanni1) <> ("×") And cellvalue((A2a - 1) * 7 + c2, jj) <> ("×") And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(2)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(1)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(3)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(4)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(5)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(6)) And cellabsence((kA - 1) * 7 + retu, tanni2) <> ("×") Then
                                             A1a = 0
                                             k = 7
                                             Do
@@ -294,13 +294,13 @@ Partial Public Class Form1
                                                 For s = 1 To 24
                                                     If cellteach1((kA - 1) * 7 + retu, s) = cellteach2((A2a - 1) * 7 + c2, jj) Then A1a = A1a + 1
                                                 Next s
-                                                If A1a = 0 And cellcolor((A2a - 1) * 7 + c2, jj) <> 3 Then
-                                                    Changetwo((kA - 1) * 7 + (retu), jj, (A2a - 1) * 7 + c2)
-                                                    tanni = 1
-                                                    Exit Do
-                                                End If
                                                 k = k - 1
                                             Loop Until k < 1
+                                            If A1a = 0 And cellcolor((A2a - 1) * 7 + c2, jj) <> 3 Then
+                                                Changetwo((kA - 1) * 7 + (retu), jj, (A2a - 1) * 7 + c2)
+                                                tanni = 1
+                                                Exit Do
+                                            End If
                                         End If
                                         c2 = c2 - 1
                                     Loop Until c2 < 1
@@ -356,13 +356,13 @@ Partial Public Class Form1
 
                                         tanni2 = 0
                                         For jthu = 1 To num
-                                            If cellteach1((kA - 1) * 7 + retu, jj) = teachername(jthu) Then
+                                            If cellteach1((A2a - 1) * 7 + c2, jj) = teachername(jthu) Then
                                                 tanni2 = jthu
                                                 Exit For
                                             End If
                                         Next
 
-                                        If cellvalue((kA - 1) * 7 + retu, jj) <> (cellvalue((A2a - 1) * 7 + c2, jj)) And cellcolor((A2a - 1) * 7 + c2, jj) <> 3 And cellabsence((A2a - 1) * 7 + c2, tanni1) <> ("×") And cellvalue((A2a - 1) * 7 + c2, jj) <> ("×") And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(2)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(1)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(3)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(4)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(5)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(6)) And cellabsence((kA - 1) * 7 + retu, tanni1) <> ("×") Then
+                                        If cellvalue((kA - 1) * 7 + retu, jj) <> (cellvalue((A2a - 1) * 7 + c2, jj)) And cellcolor((A2a - 1) * 7 + c2, jj) <> 3 And cellabsence((A2a - 1) * 7 + c2, tanni1) <> ("×") And cellvalue((A2a - 1) * 7 + c2, jj) <> ("×") And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(2)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(1)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(3)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(4)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(5)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(6)) And cellabsence((kA - 1) * 7 + retu, tanni2) <> ("×") Then
                                             A1a = 0
                                             k = 7
                                             Do
@@ -376,13 +376,13 @@ Partial Public Class Form1
                                                 For s = 1 To 24
                                                     If cellteach1((kA - 1) * 7 + retu, s) = cellteach2((A2a - 1) * 7 + c2, jj) Then A1a = A1a + 1
                                                 Next s
-                                                If A1a = 0 And cellcolor((A2a - 1) * 7 + c2, jj) <> 3 Then
-                                                    Changetwo((kA - 1) * 7 + (retu), jj, (A2a - 1) * 7 + c2)
-                                                    tanni = 1
-                                                    Exit Do
-                                                End If
                                                 k = k - 1
                                             Loop Until k < 1
+                                            If A1a = 0 And cellcolor((A2a - 1) * 7 + c2, jj) <> 3 Then
+                                                Changetwo((kA - 1) * 7 + (retu), jj, (A2a - 1) * 7 + c2)
+                                                tanni = 1
+                                                Exit Do
+                                            End If
                                         End If
                                         c2 = c2 - 1
                                     Loop Until c2 < 1

@@ -207,15 +207,16 @@ Public Class Form1CoreTests
         Ui(Sub()
                Dim f1 = Start()
                f1.Button10.PerformClick()
-               Assert.Equal({"英", "国"}, {f1.cellsubject(1, 2), f1.cellsubject(2, 2)})
+               ' 1-2's 国 on Monday period 1 clashes with 1-1's; Monday already has 英, so it swaps with Wednesday's 数.
+               Assert.Equal({"数", "英", "国"}, {f1.cellsubject(1, 2), f1.cellsubject(2, 2), f1.cellsubject(15, 2)})
                Assert.Equal({"国", "数", "道", "道", "×"}, {f1.cellsubject(1, 1), f1.cellsubject(2, 1), f1.cellsubject(4, 1), f1.cellsubject(4, 2), f1.cellsubject(3, 2)})
-               Assert.Equal({"英", "国"}, {f1.DataGridView1.Rows(3).Cells(2).Value, f1.DataGridView1.Rows(3).Cells(3).Value})
+               Assert.Equal({"数", "英"}, {f1.DataGridView1.Rows(3).Cells(2).Value, f1.DataGridView1.Rows(3).Cells(3).Value})
                Assert.Equal({Color.Empty, Color.Yellow}, {Back(f1, 1, 2), Back(f1, 4, 2)})
                Assert.Equal("1-1国", f1.cellteachersubject(1, 1))
                Assert.True(File.Exists("Data/AutoBackup/AutoBackup01.txt"))
                Assert.True(f1.Button27.Visible And f1.Button36.Visible)
                f1.Button36.PerformClick()
-               Assert.Equal({"英", "国"}, {f1.cellsubject(1, 2), f1.cellsubject(2, 2)})
+               Assert.Equal({"数", "国"}, {f1.cellsubject(1, 2), f1.cellsubject(15, 2)})
                Assert.True(File.Exists("Data/AutoBackup/AutoBackup02.txt"))
            End Sub)
     End Sub
@@ -250,13 +251,21 @@ Public Class Form1CoreTests
     End Sub
 
     <Fact>
-    Public Sub Automatic_RespectsAnAbsence_AndCountsASubjectAsItsPair()
+    Public Sub Automatic_RespectsAbsencesAndTheDaysSubjects_AndCountsASubjectAsItsPair()
         Ui(Sub()
                Dim f1 = Start()
                f1.cellabsence(2, 1) = "×"
+               f1.cellabsence(15, 1) = "×"
                f1.Button10.PerformClick()
-               ' A may not teach on slot 2, so 国 goes to Wednesday, which has no 国.
-               Assert.Equal({"数", "英", "国"}, {f1.cellsubject(1, 2), f1.cellsubject(2, 2), f1.cellsubject(15, 2)})
+               ' A may not teach on Wednesday period 1, and Monday already has 英, so 国 goes to Thursday.
+               Assert.Equal({"数", "英", "英", "国"}, {f1.cellsubject(1, 2), f1.cellsubject(2, 2), f1.cellsubject(16, 2), f1.cellsubject(23, 2)})
+           End Sub)
+        Ui(Sub()
+               Dim f1 = Start()
+               f1.cellabsence(1, 2) = "×"
+               f1.Button10.PerformClick()
+               ' B, the teacher of every 数 that 国 could swap with, may not teach on Monday period 1.
+               Assert.Equal({"国", "数", "数"}, {f1.cellsubject(1, 2), f1.cellsubject(15, 2), f1.cellsubject(23, 2)})
            End Sub)
         Ui(Sub()
                Dim f1 = Start()
