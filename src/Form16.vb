@@ -221,8 +221,8 @@ Public Class Form16
             MessageBox.Show("1～50の数字を入力してください。")
             Return
         End If
-        ' rukeihan is True when the grid shows a cumulative total or a stored week; recounting
-        ' first means the week saved is this week's counts, not those figures.
+        ' rukeihan is True when the grid shows a cumulative total, a stored week or an imported
+        ' one; recounting first means the week saved is this week's counts, not those figures.
         If rukeihan Then
             Call 週集計(0)
         End If
@@ -542,6 +542,7 @@ Public Class Form16
                         Form1.cudata(weekno, j, i) = xlWorksheet.Range("b2").Offset(i, j).Value
                     Next j
                 Next i
+                rukeihan = True
                 年間データ保存()
 
             Catch ex As Exception

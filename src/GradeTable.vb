@@ -53,11 +53,11 @@ Module GradeTable
             Next
         Next
 
-        ' Named from Form3 as Form2 names its buttons: 1-23 subjects (TextBox1-23), 25-32 this
-        ' grade's classes, 33-39 rooms (TextBox24-30), 40-96 teachers (TextBox44-100, × when
-        ' unnamed). Button24 stays ×.
+        ' Named from Form3 as Form2 names its buttons: 1-23 this grade's subjects (1年教科
+        ' TextBox1-23, 2年 126-148, 3年 149-171), 25-32 this grade's classes, 33-39 rooms
+        ' (TextBox24-30), 40-96 teachers (TextBox44-100, × when unnamed). Button24 stays ×.
         For n = 1 To 96
-            Dim nm = Form3.Controls("TextBox" & If(n < 24, n, If(n < 33, n + 68 + 8 * g, If(n < 40, n - 9, n + 4)))).Text
+            Dim nm = Form3.Controls("TextBox" & If(n < 24, n + {0, 125, 148}(g - 1), If(n < 33, n + 68 + 8 * g, If(n < 40, n - 9, n + 4)))).Text
             If n <> 24 Then f.Controls("Button" & n).Text = If(nm = "" And n >= 40, "×", nm)
         Next
 

@@ -116,7 +116,7 @@ Public Class CountTests
     End Sub
 
     <Fact>
-    Public Sub ExcelImportKeepsTheOtherSavedWeeks()
+    Public Sub ExcelImportKeepsTheOtherSavedWeeksAndAWeekSavedNextIsCounted()
         Ui(Sub()
                WriteData("Data/RealTotal/CumulativeTotal/alldata.txt", "t," & String.Join(",", Enumerable.Range(0, 25704).Select(Function(k) If(k = 504, "4", "0"))) & ",")
                Dim f16 = OpenForm16()
@@ -125,8 +125,12 @@ Public Class CountTests
                    f16.TextBox2.Text = "12345"
                    f16.TextBox3.Text = "5"
                    f16.Button9.PerformClick()
+                   f16.TextBox1.Text = "6"
+                   f16.Button1.PerformClick()
                End Using
                Assert.Equal({"4", "7"}, {Saved(1, 1, 1), Saved(5, 1, 1)})
+               ' Week 6 holds the timetable's counts (数 3), not the workbook's figures (7 and blanks) the grid showed.
+               Assert.Equal({"0", "3"}, {Saved(6, 1, 1), Saved(6, 3, 1)})
            End Sub)
     End Sub
 

@@ -137,4 +137,17 @@ Public Class GradeTableTests
            End Sub)
     End Sub
 
+    <Fact>
+    Public Sub J05_Form5And6PalettesNameTheirGradesSubjects()
+        Ui(Sub()
+               WriteData("Data/basicdata.txt", SettingsTests.Basic("AUTO", New Dictionary(Of Integer, String) From {{146, "職"}}))
+               StartProgram()
+               Forms.Form5.Close()
+               Forms.Form6.Close()
+               Forms.Form1.Button18.PerformClick()
+               Forms.Form1.Button19.PerformClick()
+               Assert.Equal({"b1", "b126", "職", "b149", "b171"}, {Forms.Form4.Button1.Text, Forms.Form5.Button1.Text, Forms.Form5.Button21.Text, Forms.Form6.Button1.Text, Forms.Form6.Button23.Text})
+           End Sub)
+    End Sub
+
 End Class

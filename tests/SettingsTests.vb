@@ -4,7 +4,7 @@ Public Class SettingsTests
     ''' A basicdata.txt line as Button21 writes it: mode, date, then each section's marker and boxes.
     ''' Box N holds "bN" (teacher boxes 44-100 are empty) unless set holds it.
     ''' </summary>
-    Private Function Basic(mode As String, Optional set1 As Dictionary(Of Integer, String) = Nothing) As String
+    Friend Shared Function Basic(mode As String, Optional set1 As Dictionary(Of Integer, String) = Nothing) As String
         Dim sb As New Text.StringBuilder(mode & ",2024/04/01 08:00:00,")
         For Each s In {("1年教科", 1, 23), ("学級", 101, 124), ("教員", 44, 100), ("教室", 24, 43), ("2年教科", 126, 148),
                        ("3年教科", 149, 171), ("自動固定", 172, 177), ("同教科処理", 178, 201), ("集計処理", 202, 221),
