@@ -375,7 +375,6 @@ Partial Public Class Form1
         Next
         If CheckBox2.Checked = True Then
             InputSurvey()
-            FirstProcess()
             入力処理()
             重複確認Form1()
         End If
@@ -500,6 +499,7 @@ Partial Public Class Form1
         For t = 1 To 35
             For n = 1 To Form3.num
                 cellteacherpieses(t, n) = 0
+                cellteacherpiesescolor(t, n) = 0
                 For d = 1 To 25 - 1
                     If cellteach1(t, d) = teachername(n) Then
                         If cellteach2(t, d) = teachername(n) Then
@@ -676,7 +676,7 @@ Partial Public Class Form1
             For c = 1 To 35
 
                 DataGridView1.Rows(r + 1).Cells(c + 1).Value = cellsubject(c, r)
-                For m = r + 1 To 24 - 1
+                For m = r + 1 To 25 - 1
                     If cellteach1(c, r) = cellteach1(c, m) Or cellteach1(c, r) = cellteach2(c, m) Then
                         If cellcolor(c, r) <> 3 Then
                             DataGridView1.Rows(r + 1).Cells(c + 1).Style.BackColor = Color.Yellow
@@ -778,7 +778,6 @@ Partial Public Class Form1
     Private Sub Button35_Click(sender As Object, e As EventArgs) Handles Button35.Click
         '入力check（Copywork の確認を貼付けなしで）
         InputSurvey()
-        FirstProcess()
         入力処理()
         重複確認Form1()
     End Sub

@@ -478,7 +478,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub 重複確認Form1()
+        FirstProcess()
+        TeacherPiecesHours()
         Hyouji()
+        重複教師教科処理()
+        InputSurvey()   'Hyouji が消した入力ミスの色を付け直す
     End Sub
 
     ''' <summary>

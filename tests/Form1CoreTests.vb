@@ -203,6 +203,34 @@ Public Class Form1CoreTests
     End Sub
 
     <Fact>
+    Public Sub J09_ClashCheckShowsTheTimetableAsItStandsAndKeepsMistakeMarks()
+        Ui(Sub()
+               Dim f1 = Start()
+               f1.grade1(1, 5, 4) = "E"
+               For c = 1 To 8 Step 7
+                   f1.grade3(c, 1, 1) = "数" : f1.grade3(c, 1, 3) = "B" : f1.grade3(c, 1, 4) = "B"
+               Next
+               Type(f1, 5, 1, "理")
+               ' E is 1-1 数T's second teacher and 1-2 国T's teacher on 金4; B has 3-1 and 3-8 on 火4.
+               Type(f1, 32, 1, "数T") : Type(f1, 32, 2, "国T") : Type(f1, 11, 17, "数") : Type(f1, 11, 24, "数")
+               Using New Dialogs()
+                   f1.Button35.PerformClick()
+               End Using
+               Assert.Equal({Color.Orange, Color.Yellow, Color.Yellow, Color.Yellow}, {Back(f1, 5, 1), Back(f1, 32, 1), Back(f1, 32, 2), Back(f1, 11, 24)})
+               f1.Button29.PerformClick()
+               Assert.Equal(Color.Yellow, Back(f1, 11, 24))
+               ' 教科設定 with 常時重複確認: 1-2 月2 becomes 数 (B) beside 1-1's 数.
+               Drag(f1.DataGridView1, 3, 3, 3, 3)
+               f1.TextBox1.Text = "数"
+               f1.CheckBox2.Checked = True
+               Using New Dialogs()
+                   f1.Button1.PerformClick()
+               End Using
+               Assert.Equal({Color.Yellow, Color.Yellow, Color.Orange}, {Back(f1, 2, 1), Back(f1, 2, 2), Back(f1, 5, 1)})
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J10_AutomaticMovesTheClashingLessonAndKeepsFixedCells()
         Ui(Sub()
                Dim f1 = Start()

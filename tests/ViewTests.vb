@@ -60,6 +60,21 @@ Public Class ViewTests
     End Sub
 
     <Fact>
+    Public Sub J12_Form9NoLongerShowsALessonAsLockedAfterItIsUnlocked()
+        Ui(Sub()
+               Dim f1 = Start()
+               For Each b In {f1.Button3, f1.Button4}
+                   Drag(f1.DataGridView1, 2, 2, 2, 2)
+                   b.PerformClick()
+                   f1.Button29.PerformClick()
+                   f1.Button22.PerformClick()
+                   Assert.Equal(If(b Is f1.Button3, Color.LightPink, Color.Empty), Forms.Form9.DataGridView1.Rows(2).Cells(2).Style.BackColor)
+                   Forms.Form9.Close()
+               Next
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J13_ManualSwapFollowsOnForm8_UndoesAndReachesForm1()
         Ui(Sub()
                Dim f1 = Start()
