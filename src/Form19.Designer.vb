@@ -30,7 +30,7 @@ Partial Class Form19
         Me.PictureBox1.BackColor = System.Drawing.Color.White
         Me.PictureBox1.Location = New System.Drawing.Point(12, 43)
         Me.PictureBox1.Name = "PictureBox1"
-        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PictureBox1.Size = New System.Drawing.Size(1643, 559)
         Me.PictureBox1.TabStop = False
         '
         'Button1

@@ -12,13 +12,16 @@ Public Class Form19
         Dim g As Graphics = Graphics.FromImage(pic)
         g.FillRectangle(Brushes.White, 0, 0, pic.Width, pic.Height)
         g.DrawImage(bmp, -(grid.Columns(0).Width + grid.Columns(0).DividerWidth), top - grid.ColumnHeadersHeight)
+        g.FillRectangle(Brushes.White, 0, 0, pic.Width, top) ' the header strip goes with the margin
         g.Dispose()
         bmp.Dispose()
         Return pic
     End Function
 
     ''' <summary>
-    ''' Takes Form18's grid into PictureBox1 again.
+    ''' Takes Form18's grid into PictureBox1 again. PictureBox1 keeps the size of the largest layout
+    ''' (1643 wide, 559 high with 24 classes), white where the picture does not reach, so Form31's
+    ''' capture of it covers img2 whole in every layout.
     ''' </summary>
     Public Sub 画像作成()
         PictureBox1.Image = 表画像(Form18.DataGridView1, 0, 0)

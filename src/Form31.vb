@@ -303,7 +303,6 @@ Public Class Form31
 
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         g.DrawRectangle(peny, x4, y4, w4, h4)
-        gc.DrawRectangle(peny, x4 * 2, y4 * 2, w4 * 2, h4 * 2)
         PictureBox1.Image = img
     End Sub
 

@@ -92,6 +92,41 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub Area1_AfterASmallerLayout_ShowsNothingOfTheOldOne()
+        Ui(Sub()
+               OpenPrint()
+               Forms.Form31.Button2.PerformClick()
+               Forms.Form19.Button1.PerformClick()
+               Forms.Form25.ComboBox1.SelectedIndex = 3
+               Forms.Form25.Button1.PerformClick()
+               Forms.Form31.Button2.PerformClick()
+               Assert.False(Drawn(945, 20, 150, 450))
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Form28_TopMargin_StaysWhite()
+        Ui(Sub()
+               Dim f1 = Start()
+               f1.atai3 = 15
+               Using New Dialogs()
+                   f1.Button34.PerformClick()
+               End Using
+               Dim p = CType(Forms.Form28.PictureBox1.Image, Bitmap)
+               Assert.True(Enumerable.Range(0, p.Width * 15).All(Function(i) p.GetPixel(i Mod p.Width, i \ p.Width).ToArgb() = Color.White.ToArgb()))
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Area4_Frame_IsNotOnThePrintCanvas()
+        Ui(Sub()
+               OpenPrint()
+               Forms.Form31.Button10.PerformClick()
+               Assert.False(Drawn(1100, 490, 250, 350))
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ミス確認_BoxNotANumber_ChangesNothing()
         Ui(Sub()
                Dim f1 = OpenPrint()
