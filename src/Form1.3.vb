@@ -71,10 +71,12 @@ Partial Public Class Form1
                                         If cellvalue((g - 1) * 7 + NOWG, i) <> cellvalue((i2 - 1) * 7 + k2, i) And cellcolor((i2 - 1) * 7 + k2, i) <> 3 And cellabsence((i2 - 1) * 7 + k2, a1) <> "×" And cellvalue((i2 - 1) * 7 + k2, i) <> "×" And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(2) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(1) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(3) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(4) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(5) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(6) And cellabsence((g - 1) * 7 + NOWG, a3) <> "×" Then
                                             Dim a4 As Integer = 0
                                             ' The a4 test follows this loop, so it sees the whole
-                                            ' day's count. The kzt scans repeat on every zk and add
-                                            ' the same amount each time.
+                                            ' day's count. The target's own slot is left out, so a
+                                            ' swap inside the clashing day is tried too. The kzt
+                                            ' scans repeat on every zk and add the same amount each
+                                            ' time.
                                             For zk = 1 To 7 Step 1
-                                                If cellvalue((i2 - 1) * 7 + k2, i) = cellvalue((g - 1) * 7 + zk, i) Then
+                                                If cellvalue((i2 - 1) * 7 + k2, i) = cellvalue((g - 1) * 7 + zk, i) And (i2 <> g Or zk <> k2) Then
                                                     a4 += 1
                                                 End If
                                                 ' Counts the target's first teacher wherever it is
@@ -157,7 +159,7 @@ Partial Public Class Form1
                                         If cellvalue((g - 1) * 7 + NOWG, i) <> cellvalue((i2 - 1) * 7 + k2, i) And cellcolor((i2 - 1) * 7 + k2, i) <> 3 And cellabsence((i2 - 1) * 7 + k2, a1) <> "×" And cellvalue((i2 - 1) * 7 + k2, i) <> "×" And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(2) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(1) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(3) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(4) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(5) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(6) And cellabsence((g - 1) * 7 + NOWG, a3) <> "×" Then
                                             Dim a4 As Integer = 0
                                             For zk = 1 To 7 Step 1
-                                                If cellvalue((i2 - 1) * 7 + k2, i) = cellvalue((g - 1) * 7 + zk, i) Then
+                                                If cellvalue((i2 - 1) * 7 + k2, i) = cellvalue((g - 1) * 7 + zk, i) And (i2 <> g Or zk <> k2) Then
                                                     a4 += 1
                                                 End If
                                                 For kzt = 1 To 24 Step 1
@@ -234,7 +236,7 @@ Partial Public Class Form1
                                         If cellvalue((g - 1) * 7 + NOWG, i) <> cellvalue((i2 - 1) * 7 + k2, i) And cellcolor((i2 - 1) * 7 + k2, i) <> 3 And cellabsence((i2 - 1) * 7 + k2, a1) <> "×" And cellvalue((i2 - 1) * 7 + k2, i) <> "×" And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(2) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(1) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(3) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(4) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(5) And cellvalue((i2 - 1) * 7 + k2, i) <> bcontd(6) And cellabsence((g - 1) * 7 + NOWG, a3) <> "×" Then
                                             Dim a4 As Integer = 0
                                             For zk = 1 To 7 Step 1
-                                                If cellvalue((i2 - 1) * 7 + k2, i) = cellvalue((g - 1) * 7 + zk, i) Then
+                                                If cellvalue((i2 - 1) * 7 + k2, i) = cellvalue((g - 1) * 7 + zk, i) And (i2 <> g Or zk <> k2) Then
                                                     a4 += 1
                                                 End If
                                                 For kzt = 1 To 24 Step 1

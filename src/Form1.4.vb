@@ -110,8 +110,8 @@ Partial Public Class Form1
                                             Do
                                                 ' Rejects the candidate if its lesson already
                                                 ' appears at period jj in row k of the clashing
-                                                ' group.
-                                                If (cellvalue((A2a - 1) * 7 + c2, jj)) = (cellvalue((kA - 1) * 7 + k, jj)) Then A1a = A1a + 1
+                                                ' group, the candidate's own row left out.
+                                                If (cellvalue((A2a - 1) * 7 + c2, jj)) = (cellvalue((kA - 1) * 7 + k, jj)) And (A2a <> kA Or k <> c2) Then A1a = A1a + 1
                                                 ' These three scans reject the candidate in three
                                                 ' cases, checked across periods 1 to 24 of the
                                                 ' clashing row. Its first teacher appears among the
@@ -202,7 +202,7 @@ Partial Public Class Form1
                                             A1a = 0
                                             k = 7
                                             Do
-                                                If (cellvalue((A2a - 1) * 7 + c2, jj)) = (cellvalue((kA - 1) * 7 + k, jj)) Then A1a = A1a + 1
+                                                If (cellvalue((A2a - 1) * 7 + c2, jj)) = (cellvalue((kA - 1) * 7 + k, jj)) And (A2a <> kA Or k <> c2) Then A1a = A1a + 1
                                                 For s = 1 To 24
                                                     If cellteach1((kA - 1) * 7 + retu, s) = cellteach1((A2a - 1) * 7 + c2, jj) Then A1a = A1a + 1
                                                 Next s
@@ -284,7 +284,7 @@ Partial Public Class Form1
                                             A1a = 0
                                             k = 7
                                             Do
-                                                If (cellvalue((A2a - 1) * 7 + c2, jj)) = (cellvalue((kA - 1) * 7 + k, jj)) Then A1a = A1a + 1
+                                                If (cellvalue((A2a - 1) * 7 + c2, jj)) = (cellvalue((kA - 1) * 7 + k, jj)) And (A2a <> kA Or k <> c2) Then A1a = A1a + 1
                                                 For s = 1 To 24
                                                     If cellteach1((kA - 1) * 7 + retu, s) = cellteach1((A2a - 1) * 7 + c2, jj) Then A1a = A1a + 1
                                                 Next s
@@ -366,7 +366,7 @@ Partial Public Class Form1
                                             A1a = 0
                                             k = 7
                                             Do
-                                                If (cellvalue((A2a - 1) * 7 + c2, jj)) = (cellvalue((kA - 1) * 7 + k, jj)) Then A1a = A1a + 1
+                                                If (cellvalue((A2a - 1) * 7 + c2, jj)) = (cellvalue((kA - 1) * 7 + k, jj)) And (A2a <> kA Or k <> c2) Then A1a = A1a + 1
                                                 For s = 1 To 24
                                                     If cellteach1((kA - 1) * 7 + retu, s) = cellteach1((A2a - 1) * 7 + c2, jj) Then A1a = A1a + 1
                                                 Next s

@@ -542,6 +542,7 @@ Partial Public Class Form1
         TeacherPiecesHours()
         TeacherHoursProcess()
         Hyouji()
+        重複教師教科処理()
     End Sub
 
 End Class

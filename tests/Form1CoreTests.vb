@@ -235,16 +235,16 @@ Public Class Form1CoreTests
         Ui(Sub()
                Dim f1 = Start()
                f1.Button10.PerformClick()
-               ' 1-2's 国 on Monday period 1 clashes with 1-1's; Monday already has 英, so it swaps with Wednesday's 数.
-               Assert.Equal({"数", "英", "国"}, {f1.cellsubject(1, 2), f1.cellsubject(2, 2), f1.cellsubject(15, 2)})
+               ' 1-2's 国 on Monday period 1 clashes with 1-1's; the first lesson that fits is Monday's own 英.
+               Assert.Equal({"英", "国", "数"}, {f1.cellsubject(1, 2), f1.cellsubject(2, 2), f1.cellsubject(15, 2)})
                Assert.Equal({"国", "数", "道", "道", "×"}, {f1.cellsubject(1, 1), f1.cellsubject(2, 1), f1.cellsubject(4, 1), f1.cellsubject(4, 2), f1.cellsubject(3, 2)})
-               Assert.Equal({"数", "英"}, {f1.DataGridView1.Rows(3).Cells(2).Value, f1.DataGridView1.Rows(3).Cells(3).Value})
+               Assert.Equal({"英", "国"}, {f1.DataGridView1.Rows(3).Cells(2).Value, f1.DataGridView1.Rows(3).Cells(3).Value})
                Assert.Equal({Color.Empty, Color.Yellow}, {Back(f1, 1, 2), Back(f1, 4, 2)})
                Assert.Equal("1-1国", f1.cellteachersubject(1, 1))
                Assert.True(File.Exists("Data/AutoBackup/AutoBackup01.txt"))
                Assert.True(f1.Button27.Visible And f1.Button36.Visible)
                f1.Button36.PerformClick()
-               Assert.Equal({"数", "国"}, {f1.cellsubject(1, 2), f1.cellsubject(15, 2)})
+               Assert.Equal({"英", "国"}, {f1.cellsubject(1, 2), f1.cellsubject(2, 2)})
                Assert.True(File.Exists("Data/AutoBackup/AutoBackup02.txt"))
            End Sub)
     End Sub
@@ -285,14 +285,15 @@ Public Class Form1CoreTests
                f1.cellabsence(2, 1) = "×"
                f1.cellabsence(15, 1) = "×"
                f1.Button10.PerformClick()
-               ' A may not teach on Wednesday period 1, and Monday already has 英, so 国 goes to Thursday.
+               ' A may not teach on Monday period 2 or Wednesday period 1, and Monday already has 英, so 国 goes to Thursday.
                Assert.Equal({"数", "英", "英", "国"}, {f1.cellsubject(1, 2), f1.cellsubject(2, 2), f1.cellsubject(16, 2), f1.cellsubject(23, 2)})
            End Sub)
         Ui(Sub()
                Dim f1 = Start()
                f1.cellabsence(1, 2) = "×"
+               f1.cellabsence(1, 3) = "×"
                f1.Button10.PerformClick()
-               ' B, the teacher of every 数 that 国 could swap with, may not teach on Monday period 1.
+               ' B and C, the teachers of every lesson that 国 could swap with, may not teach on Monday period 1.
                Assert.Equal({"国", "数", "数"}, {f1.cellsubject(1, 2), f1.cellsubject(15, 2), f1.cellsubject(23, 2)})
            End Sub)
         Ui(Sub()
@@ -303,6 +304,23 @@ Public Class Form1CoreTests
                ' 国T counts as 国, so 国 no longer goes to Wednesday.
                Assert.Equal({"数", "英", "国T"}, {f1.cellsubject(15, 2), f1.cellsubject(16, 2), f1.cellsubject(17, 2)})
                Assert.NotEqual(f1.cellteach1(1, 1), f1.cellteach1(1, 2))
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SecondTeachersClash_IsColouredByTheRecount_AndRepairedInsideItsDay()
+        Ui(Sub()
+               Dim f1 = Start()
+               ' 1-1's 国 is A with D, 1-2's is E with D: only the second teacher clashes on Monday period 1.
+               f1.grade1(1, 1, 4) = "D" : f1.grade1(2, 1, 3) = "E" : f1.grade1(2, 1, 4) = "D"
+               f1.Button29.PerformClick()
+               Assert.Equal({Color.Yellow, Color.Yellow}, {Back(f1, 1, 1), Back(f1, 1, 2)})
+               ' E may not teach on Wednesday period 1 or Thursday period 2, and 1-1 has 国 every day.
+               f1.cellabsence(15, 5) = "×"
+               f1.cellabsence(23, 5) = "×"
+               f1.Button10.PerformClick()
+               Assert.Equal({"英", "数", "国", "国"}, {f1.cellsubject(1, 1), f1.cellsubject(2, 1), f1.cellsubject(3, 1), f1.cellsubject(1, 2)})
+               Assert.Equal(Color.Empty, Back(f1, 1, 2))
            End Sub)
     End Sub
 

@@ -49,12 +49,12 @@ Public Class ViewTests
                f1.Button12.PerformClick()
                Assert.Equal({"1-2", "×"}, {Forms.Form10.DataGridView1.Rows(3).Cells(2).Value, Forms.Form10.DataGridView1.Rows(3).Cells(4).Value})
                f1.Button13.PerformClick()
-               Assert.Equal("B", Forms.Form11.DataGridView1.Rows(3).Cells(2).Value)
+               Assert.Equal("C", Forms.Form11.DataGridView1.Rows(3).Cells(2).Value)
                f1.Button21.PerformClick()
                Assert.Equal("D", Forms.Form12.DataGridView1.Rows(3).Cells(5).Value)
                f1.Button23.PerformClick()
                g = Forms.Form13.DataGridView1
-               Assert.Equal({"数", "道"}, {g.Rows(3).Cells(2).Value, g.Rows(3).Cells(5).Value})
+               Assert.Equal({"英", "道"}, {g.Rows(3).Cells(2).Value, g.Rows(3).Cells(5).Value})
                Assert.Equal({Color.Empty, Color.Yellow}, {g.Rows(3).Cells(2).Style.BackColor, g.Rows(3).Cells(5).Style.BackColor})
            End Sub)
     End Sub
