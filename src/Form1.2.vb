@@ -101,6 +101,8 @@ Partial Public Class Form1
 
         fd.Title = "保存するファイルを選択してください"
         If fd.ShowDialog() = DialogResult.OK Then
+        Else
+            Return
         End If
 
         Try
@@ -191,6 +193,8 @@ Partial Public Class Form1
         fd.Title = "開くファイルを選択してください"
 
         If fd.ShowDialog() = DialogResult.OK Then
+        Else
+            Return
         End If
 
         Try
@@ -265,6 +269,8 @@ Partial Public Class Form1
         fd.Title = "開くファイルを選択してください"
 
         If fd.ShowDialog() = DialogResult.OK Then
+        Else
+            Return
         End If
 
         Try

@@ -65,7 +65,7 @@ Public Class Form14
         '重複チェック
         For i = 1 To 24
             For j = 1 To 35
-                For k = (i + 1) To 23
+                For k = (i + 1) To 24
                     If Form1.cellteach1(j, i) = Form1.cellteach1(j, k) Or Form1.cellteach1(j, i) = Form1.cellteach2(j, k) Then
                         If Form1.cellcolor(j, i) <> 3 Then
                             Form1.DataGridView1.Rows(i + 1).Cells(j + 1).Style.BackColor = Color.Yellow
@@ -251,7 +251,7 @@ Public Class Form14
         '重複チェック
         For i = 1 To 24
             For j = 1 To 35
-                For k = (i + 1) To 23
+                For k = (i + 1) To 24
                     If Form1.cellteach1(j, i) = Form1.cellteach1(j, k) Or Form1.cellteach1(j, i) = Form1.cellteach2(j, k) Then
                         If Form1.cellcolor(j, i) <> 3 Then
                             DataGridView1.Rows(i + 1).Cells(j + 1).Style.BackColor = Color.Yellow
@@ -309,7 +309,7 @@ Public Class Form14
         ' row, so both cells belong to one class and sit in different slots. Because co2 must
         ' exceed 1, a single click after the reset to -1 below does nothing until a new
         ' double-click.
-        If Not co1 = co2 And ro1 = ro2 And co1 > 1 And co2 > 1 And ro1 > 1 And ro2 > 1 And co1 < 36 And ro1 < 26 Then
+        If Not co1 = co2 And ro1 = ro2 And co1 > 1 And co2 > 1 And ro1 > 1 And ro2 > 1 And co1 < 37 And ro1 < 26 Then
             '縦座標の計算
             gtop1 = 85 + 18 * (ro1) - 100
             ' Boxes sit 100 px up and left of the cell, using the fixed row height 18 and a column
@@ -392,7 +392,7 @@ Public Class Form14
                 back(1, 2) = ro1
                 back(1, 3) = co2
                 back(1, 4) = ro2
-                tnum = tnum + 1
+                tnum = Math.Min(tnum + 1, 10)
                 Label13.Text = "戻し可能数残り：" & tnum.ToString
                 重複調査()
                 co1 = -1
@@ -466,7 +466,7 @@ Public Class Form14
         '重複チェック
         For i = 1 To 24
             For j = 1 To 35
-                For k = (i + 1) To 23
+                For k = (i + 1) To 24
                     ' For each slot j, class i is compared with the classes after it. If its
                     ' cellteach1 matches either teacher of class k, both cells are marked, unless
                     ' cellcolor(j, i) is 3.
@@ -538,8 +538,8 @@ Public Class Form14
         co2 = e.ColumnIndex      'クリック列の取得
         ro2 = e.RowIndex         'クリック行の取得
 
-        ' The source may be any timetable cell in grid columns 2–35 and rows 2–25.
-        If co2 > 1 And ro2 > 1 And co2 < 36 And ro2 < 26 Then
+        ' The source may be any timetable cell in grid columns 2–36 and rows 2–25.
+        If co2 > 1 And ro2 > 1 And co2 < 37 And ro2 < 26 Then
             '縦座標の計算
 
             gtop2 = 85 + 18 * (ro2) - 100

@@ -284,6 +284,8 @@ Public Class Form16
         SF1.Title = "保存するファイルを選択してください"
 
         If SF1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+        Else
+            Return
         End If
         Try
             'StreamWriterインスタンスを生成する（UTF-8版）
@@ -341,6 +343,8 @@ Public Class Form16
         SF1.Title = "保存するファイルを選択してください"
 
         If SF1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+        Else
+            Return
         End If
         Try
             'StreamWriterインスタンスを生成する（UTF-8版）
@@ -621,18 +625,18 @@ Public Class Form16
     End Sub
 
     Private Sub TextBox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox1.KeyPress
-        If e.KeyChar < CChar("0") OrElse CChar("9") < e.KeyChar Then
+        If (e.KeyChar < CChar("0") OrElse CChar("9") < e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub TextBox2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox2.KeyPress
-        If e.KeyChar < CChar("0") OrElse CChar("9") < e.KeyChar Then
+        If (e.KeyChar < CChar("0") OrElse CChar("9") < e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
     Private Sub TextBox3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox3.KeyPress
-        If e.KeyChar < CChar("0") OrElse CChar("9") < e.KeyChar Then
+        If (e.KeyChar < CChar("0") OrElse CChar("9") < e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
@@ -664,13 +668,13 @@ Public Class Form16
             Dim check As Integer = co2
             co2 = co1
             co1 = check
-            gleft = 32 * co1
+            gleft = 32 * co1 - 40
         End If
         If ro1 > ro2 Then
             Dim check As Integer = ro2
             ro2 = ro1
             ro1 = check
-            gtop = 18 * ro1 - 40
+            gtop = 18 * ro1
         End If
         GroupBox6.Top = gtop
         GroupBox6.Left = gleft
@@ -696,7 +700,7 @@ Public Class Form16
     End Sub
     'GroupBox6に入力する
     Private Sub TextBox4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox4.KeyPress
-        If e.KeyChar < CChar("0") OrElse CChar("9") < e.KeyChar Then
+        If (e.KeyChar < CChar("0") OrElse CChar("9") < e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
@@ -739,10 +743,14 @@ Public Class Form16
         Dim tesbm As New Bitmap(DataGridView1.Width - 30, DataGridView1.Height - 35)
         Dim g As Graphics = Graphics.FromImage(tesbm)
         g.DrawImage(bmp, -27, -30)
+        g.Dispose()
+        bmp.Dispose()
         Dim result As DialogResult = MessageBox.Show("クリックボードにコピーしますか？", "", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
         If result = DialogResult.Yes Then
             Clipboard.SetDataObject(tesbm)
             MessageBox.Show("クリックボードにコピーしました。")
+        Else
+            tesbm.Dispose()
         End If
     End Sub
 

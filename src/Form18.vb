@@ -476,9 +476,8 @@ Public Class Form18
             DataGridView1.Columns(b).Resizable = DataGridViewTriState.False
         Next
 
-        ' Locks rows 1 to cnum + 4. Form1.cnum must be at most 23, or Rows(b + 1) runs past the
-        ' last row (index 27).
-        Dim f As Integer = Form1.cnum + 3
+        ' Locks rows 1 to 26, the header and the three fixed groups of 8 classes.
+        Dim f As Integer = 25
         For b = 0 To f
             DataGridView1.Rows(b + 1).Resizable = DataGridViewTriState.False
         Next
@@ -499,9 +498,10 @@ Public Class Form18
                 Next
             Next
         Next
+        ' Column k + 1 takes the font when the slot mapped to it above holds a subject.
         For j As Integer = 1 To 24
             For k As Integer = 0 To 30
-                If Form1.cellsubject(k, j) <> "×" Then
+                If Form1.cellsubject((k - 1) \ 6 * 7 + (k - 1) Mod 6 + 1, j) <> "×" Then
                     DataGridView1.Rows(j + 2).Cells(k + 1).Style.Font = New Font("MS UI Gothic", fosi)
                 End If
             Next

@@ -133,7 +133,7 @@ Public Class Form26
                     DataGridView1.Rows(Form1.cnum1 + Form1.cnum2 + i + 3).Cells(1).Value = Form1.classname(i + 16)
                 Next
                 DataGridView1.Rows(Form1.cnum + 4).Cells(1).Value = "×"
-                For i = 0 To Form1.cnum + 1
+                For i = 0 To Form1.cnum + 3
                     DataGridView1.Rows(i + 1).Resizable = DataGridViewTriState.[False]
                 Next
             Else

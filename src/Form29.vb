@@ -126,7 +126,7 @@ Public Class Form29
             ' This runs after the yellow pass, so an unavailable period shows pink even when it is
             ' also double-booked.
             For x = 1 To Form1.num
-                For i = 1 To 31
+                For i = 1 To 34
                     ' The source has seven slots per day but the grid has six columns per day, so
                     ' each later day shifts one column further left and slots 7, 14, 21 and 28 get
                     ' no colour. For example, slot 8 (day 2, period 1) goes to cell 8 and slot 15
@@ -161,6 +161,8 @@ Public Class Form29
             ' The negative offsets push the top 34 and left 19 pixel strips of the snapshot off
             ' the canvas. This trims the header and ID area from the image.
             g.DrawImage(DataBmp, -19, -34)
+            g.Dispose()
+            DataBmp.Dispose()
             PictureBox1.Image = canvas
 
         Else
@@ -285,6 +287,8 @@ Public Class Form29
             Dim g As Graphics = Graphics.FromImage(canvas)
             g.FillRectangle(Brushes.White, 0, 0, 1623, 600)
             g.DrawImage(DataBmp, -19, -33)
+            g.Dispose()
+            DataBmp.Dispose()
             PictureBox1.Image = canvas
 
         End If

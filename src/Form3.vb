@@ -215,6 +215,8 @@ Partial Public Class Form3
         'ダイアログを表示する
         If openFileDialog1.ShowDialog() =
             System.Windows.Forms.DialogResult.OK Then
+        Else
+            Return
         End If
 
         Try
@@ -386,6 +388,8 @@ Partial Public Class Form3
 
         If saveFileDialog1.ShowDialog() =
             System.Windows.Forms.DialogResult.OK Then
+        Else
+            Return
         End If
 
         Try

@@ -257,6 +257,7 @@ Public Class Form31
         Dim bmp As New Bitmap(Form19.PictureBox1.Width * 2, Form19.PictureBox1.Height * 2)
         Form19.PictureBox1.DrawToBitmap(bmp, New Rectangle(0, 0, Form19.PictureBox1.Width * 2, Form19.PictureBox1.Height * 2))
         g2.DrawImage(bmp, 0, 0)
+        bmp.Dispose()
         ' img2 holds the class timetable. It is scaled into area 1 on the preview and drawn at
         ' double scale on the canvas.
         g.DrawImage(img2, x1, y1, w1, h1)
@@ -298,6 +299,7 @@ Public Class Form31
 
         g.DrawImage(bmp, x3, y3, w3, h3)
         gc.DrawImage(bmp, x3 * 2, y3 * 2, w3 * 2, h3 * 2)
+        bmp.Dispose()
         PictureBox1.Image = img
     End Sub
 
@@ -313,6 +315,7 @@ Public Class Form31
         Form21.PictureBox1.DrawToBitmap(bmp, New Rectangle(0, 0, Form21.PictureBox1.Width, Form21.PictureBox1.Height))
         g.DrawImage(bmp, x4, y4, w4, h4)
         gc.DrawImage(bmp, x4 * 2, y4 * 2, w4 * 2, h4 * 2)
+        bmp.Dispose()
         PictureBox1.Image = img
     End Sub
 
@@ -481,9 +484,9 @@ Public Class Form31
         defD.Title = "呼び込むファイルを選択してください"
 
         If defD.ShowDialog() = DialogResult.OK Then
-            ' Image.FromFile keeps the file open for as long as the Image object exists.
             Dim orgImg As Image = Image.FromFile(defD.FileName)
             Clipboard.SetImage(orgImg) ' クリップボードに保存
+            orgImg.Dispose()
             MessageBox.Show("画像をクリップボードにセットしました。")
         End If
     End Sub
@@ -502,6 +505,7 @@ Public Class Form31
         Dim img1 As New Bitmap(Form19.PictureBox1.Width * 2, Form19.PictureBox1.Height * 2)
         Form19.PictureBox1.DrawToBitmap(img1, New Rectangle(0, 0, Form19.PictureBox1.Width * 2, Form19.PictureBox1.Height * 2))
         g2.DrawImage(img1, 0, 0)
+        img1.Dispose()
         gc.DrawImage(img2, x1 * 2, y1 * 2, w1 * 2, h1 * 2)
 
         gc.DrawImage(Form29.canvas, x2 * 2, y2 * 2, w2 * 2, h2 * 2)
@@ -509,10 +513,12 @@ Public Class Form31
         Dim img3 As New Bitmap(Form28.PictureBox1.Width, Form28.PictureBox1.Height)
         Form28.PictureBox1.DrawToBitmap(img3, New Rectangle(0, 0, Form28.PictureBox1.Width, Form28.PictureBox1.Height))
         gc.DrawImage(img3, x3 * 2, y3 * 2, w3 * 2, h3 * 2)
+        img3.Dispose()
 
         Dim img4 As New Bitmap(Form21.PictureBox1.Width, Form21.PictureBox1.Height)
         Form21.PictureBox1.DrawToBitmap(img4, New Rectangle(0, 0, Form21.PictureBox1.Width, Form21.PictureBox1.Height))
         gc.DrawImage(img4, x4 * 2, y4 * 2, w4 * 2, h4 * 2)
+        img4.Dispose()
 
         '''' 枠付き画像設定  1'''
         'ファイル開く設定
@@ -533,6 +539,7 @@ Public Class Form31
         ' Area 5 on the canvas: the preview defaults 0, 0, 200, 20 become 0, 0, 400, 40.
         srcRect = New Rectangle(x5 * 2, y5 * 2, w5 * 2, h5 * 2)
         gc.DrawImage(g, srcRect)
+        g.Dispose()
 
     End Sub
 
@@ -598,12 +605,14 @@ Public Class Form31
             ' double scale on the canvas, with no regard to its own proportions.
             g.DrawImage(orgImg, x5, y5, w5, h5)
             gc.DrawImage(orgImg, x5 * 2, y5 * 2, w5 * 2, h5 * 2)
+            orgImg.Dispose()
         End If
         PictureBox1.Image = img
     End Sub
 
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
         g.FillRectangle(Brushes.White, x5, y5, w5, h5)
+        gc.FillRectangle(Brushes.White, x5 * 2, y5 * 2, w5 * 2, h5 * 2)
 
         PictureBox1.Image = img
     End Sub
@@ -656,6 +665,7 @@ Public Class Form31
 
     Private Sub Button21_Click(sender As Object, e As EventArgs) Handles Button21.Click
         g.FillRectangle(Brushes.White, x6, y6, w6, h6)
+        gc.FillRectangle(Brushes.White, x6 * 2, y6 * 2, w6 * 2, h6 * 2)
         PictureBox1.Image = img
     End Sub
 
@@ -675,6 +685,7 @@ Public Class Form31
             h6 = Integer.Parse(TextBox27.Text)
             g.DrawImage(orgImg, x6, y6, w6, h6)
             gc.DrawImage(orgImg, x6 * 2, y6 * 2, w6 * 2, h6 * 2)
+            orgImg.Dispose()
         End If
         PictureBox1.Image = img
     End Sub
@@ -746,11 +757,13 @@ Public Class Form31
 
     Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click
         g.FillRectangle(Brushes.White, x7, y7, w7, h7)
+        gc.FillRectangle(Brushes.White, x7 * 2, y7 * 2, w7 * 2, h7 * 2)
         PictureBox1.Image = img
     End Sub
 
     Private Sub Button27_Click(sender As Object, e As EventArgs) Handles Button27.Click
         g.FillRectangle(Brushes.White, x8, y8, w8, h8)
+        gc.FillRectangle(Brushes.White, x8 * 2, y8 * 2, w8 * 2, h8 * 2)
         PictureBox1.Image = img
     End Sub
 
@@ -770,6 +783,7 @@ Public Class Form31
             h7 = Integer.Parse(TextBox32.Text)
             g.DrawImage(orgImg, x7, y7, w7, h7)
             gc.DrawImage(orgImg, x7 * 2, y7 * 2, w7 * 2, h7 * 2)
+            orgImg.Dispose()
         End If
         PictureBox1.Image = img
     End Sub
@@ -790,6 +804,7 @@ Public Class Form31
             h8 = Integer.Parse(TextBox36.Text)
             g.DrawImage(orgImg, x8, y8, w8, h8)
             gc.DrawImage(orgImg, x8 * 2, y8 * 2, w8 * 2, h8 * 2)
+            orgImg.Dispose()
         End If
         PictureBox1.Image = img
     End Sub

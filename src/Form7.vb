@@ -416,7 +416,7 @@ Public Class Form7
 
         For j = 1 To Form1.num
             For i = 1 To 35
-                DataGridView1.Rows(1 + j).Cells(i + 1).Value = Form1.cellabsence(i, j)
+                Form1.cellabsence(i, j) = DataGridView1.Rows(1 + j).Cells(i + 1).Value
                 If Form1.cellabsence(i, j) = "×" Then
                     DataGridView1.Rows(1 + j).Cells(i + 1).Style.BackColor = Color.LightPink
                 End If

@@ -135,7 +135,7 @@ Public Class Form8
         Dim NowRow As Integer = e.RowIndex
 
         'クリック場所がセルである場合 
-        If NowColumn > 1 And NowRow > 1 And NowColumn < 36 And NowRow < Form1.num + 2 Then
+        If NowColumn > 1 And NowRow > 1 And NowColumn < 37 And NowRow < Form1.num + 2 Then
 
             'GroupBox1の位置指定 
             Dim ton As Integer

@@ -25,9 +25,11 @@ Public Class CountTests
         Return Forms.Form16
     End Function
 
+    Private Const Alldata = "Data/RealTotal/CumulativeTotal/alldata.txt"
+
     ''' <summary>cudata(week, column, class) as alldata.txt holds it.</summary>
     Private Shared Function Saved(week As Integer, column As Integer, cls As Integer) As String
-        Return File.ReadAllText("Data/RealTotal/CumulativeTotal/alldata.txt").Split(","c)(1 + week * 504 + (cls - 1) * 21 + column - 1)
+        Return File.ReadAllText(Alldata).Split(","c)(1 + week * 504 + (cls - 1) * 21 + column - 1)
     End Function
 
     ''' <summary>Excel/Opagg.xlsx with 7 in C3 (class 1, column 1) and 9 in W26 (class 24, column 21).</summary>
@@ -46,6 +48,7 @@ Public Class CountTests
                    Assert.Equal({"3", "32", "35", "1"}, {4, 5, 16, 17}.Select(Function(c) CStr(g.Rows(2).Cells(c).Value)))
                    Assert.Equal("×", g.Rows(25).Cells(1).Value)
                    f16.TextBox1.Text = "2"
+                   d.FileNames.Enqueue(Alldata)
                    f16.Button1.PerformClick()
                    Assert.Equal("3", Saved(2, 3, 1))
                    Assert.Equal("35", Saved(2, 15, 1))
@@ -64,6 +67,7 @@ Public Class CountTests
                    f16.TextBox2.Text = "12345"
                    Assert.True(f16.GroupBox3.Visible)
                    f16.TextBox3.Text = "5"
+                   d.FileNames.Enqueue(Alldata)
                    f16.Button9.PerformClick()
                    Assert.Equal({"7", "9"}, {Saved(5, 1, 1), Saved(5, 21, 24)})
 
@@ -76,10 +80,18 @@ Public Class CountTests
                End Using
                ' Mono's clipboard gives no picture back; the copy is seen replacing the text.
                Assert.False(Clipboard.ContainsText())
-               Using New Dialogs(DialogResult.Yes)
+               ' Cancelled in the file dialog, neither a week nor the reset is written.
+               Using New Dialogs(DialogResult.OK, DialogResult.Cancel, DialogResult.Yes, DialogResult.Cancel)
+                   f16.TextBox1.Text = "3"
+                   f16.Button1.PerformClick()
                    f16.Button7.PerformClick()
                End Using
-               Assert.StartsWith("初期化,0,0,", File.ReadAllText("Data/RealTotal/CumulativeTotal/alldata.txt"))
+               Assert.Equal({"0", "7"}, {Saved(3, 3, 1), Saved(5, 1, 1)})
+               Using d As New Dialogs(DialogResult.Yes)
+                   d.FileNames.Enqueue(Alldata)
+                   f16.Button7.PerformClick()
+               End Using
+               Assert.StartsWith("初期化,0,0,", File.ReadAllText(Alldata))
 
                f16.TextBox1.Text = "5"
                f16.Close()
@@ -100,6 +112,7 @@ Public Class CountTests
                    f16.TextBox1.Text = "51"
                    Assert.Equal("3", f16.TextBox1.Text)
                    Assert.Equal("3週までの累計数表示", f16.Button2.Text)
+                   d.FileNames.Enqueue(Alldata)
                    f16.Button1.PerformClick()
                    Assert.Equal("3", Saved(3, 3, 1))
                    f16.Button2.PerformClick()
@@ -118,10 +131,12 @@ Public Class CountTests
     <Fact>
     Public Sub ExcelImportKeepsTheOtherSavedWeeksAndAWeekSavedNextIsCounted()
         Ui(Sub()
-               WriteData("Data/RealTotal/CumulativeTotal/alldata.txt", "t," & String.Join(",", Enumerable.Range(0, 25704).Select(Function(k) If(k = 504, "4", "0"))) & ",")
+               WriteData(Alldata, "t," & String.Join(",", Enumerable.Range(0, 25704).Select(Function(k) If(k = 504, "4", "0"))) & ",")
                Dim f16 = OpenForm16()
                MakeOpagg()
-               Using New Dialogs()
+               Using d As New Dialogs()
+                   d.FileNames.Enqueue(Alldata)
+                   d.FileNames.Enqueue(Alldata)
                    f16.TextBox2.Text = "12345"
                    f16.TextBox3.Text = "5"
                    f16.Button9.PerformClick()
@@ -137,7 +152,7 @@ Public Class CountTests
     <Fact>
     Public Sub ShortAlldataLineKeepsWhatItRead()
         Ui(Sub()
-               WriteData("Data/RealTotal/CumulativeTotal/alldata.txt", "2024/04/01 08:00:00,4,0,2,")
+               WriteData(Alldata, "2024/04/01 08:00:00,4,0,2,")
                Dim f16 = OpenForm16()
                Dim f1 = Forms.Form1
                f1.cudata(3, 1, 1) = 9

@@ -100,13 +100,15 @@ Friend Module Harness
         End Sub
 
         Private Sub Tick(sender As Object, e As EventArgs)
-            For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            ' Only the newest modal window: a question over a file dialog (replace the file?) comes first.
+            For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal).Reverse().Take(1).ToList()
                 If f.Modal Then
                     Captions.Add(f.Text)
                     Dim box = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
                     If box IsNot Nothing And FileNames.Count > 0 Then
                         box.Text = Path.GetFullPath(FileNames.Dequeue())
-                        f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" Or b.Text = "Open").PerformClick()
+                        ' Clicked after this tick, so that a question it raises is answered by the next one.
+                        f.BeginInvoke(New Action(AddressOf f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" Or b.Text = "Open").PerformClick))
                     Else
                         f.DialogResult = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
                     End If

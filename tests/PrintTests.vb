@@ -69,6 +69,11 @@ Public Class PrintTests
                f19.Button9.PerformClick()
                Assert.True(Drawn(0, 20, 1100, 450))
                Assert.True(f31.canvas.GetPixel(200, 20).R > 200 And f31.canvas.GetPixel(200, 20).G < 80)
+               ' Area 5, drawn from its file by the rebuild, is cleared from the print canvas too.
+               Dim area5 = {f31.TextBox19, f31.TextBox20, f31.TextBox21, f31.TextBox22}.Select(Function(t) CInt(t.Text)).ToArray()
+               Assert.True(Drawn(area5(0), area5(1), area5(2), area5(3)))
+               f31.Button18.PerformClick()
+               Assert.False(Drawn(area5(0), area5(1), area5(2), area5(3)))
 
                ' Printing needs a printer (README): without one the page's margins cannot be read.
                If Printing.PrinterSettings.InstalledPrinters.Count = 0 Then
@@ -123,6 +128,23 @@ Public Class PrintTests
                OpenPrint()
                Forms.Form31.Button10.PerformClick()
                Assert.False(Drawn(1100, 490, 250, 350))
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SixPeriodLayout_TakesTwentyFourClassesAndShowsAbsencesUpToFridayPeriod6()
+        Ui(Sub()
+               Dim f1 = Start()
+               f1.classname(24) = "3-8" : f1.cnum3 = 8 : f1.cnum = 24
+               f1.mode = 2
+               f1.cellabsence(33, 1) = "×"
+               f1.Button10.PerformClick()
+               Using New Dialogs()
+                   f1.Button34.PerformClick()
+               End Using
+               Assert.Equal({"3-8", f1.cellsubject(1, 1)}, {Forms.Form18.DataGridView1.Rows(26).Cells(1).Value, Forms.Form18.DataGridView1.Rows(3).Cells(2).Value})
+               ' Slot 33 (Friday period 5) is column 30 of the six-period teachers' table.
+               Assert.Equal(Color.LightPink, Forms.Form29.DataGridView1.Rows(2).Cells(30).Style.BackColor)
            End Sub)
     End Sub
 

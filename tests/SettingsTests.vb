@@ -44,9 +44,8 @@ Public Class SettingsTests
                Assert.Equal("b124", f1.classname(24))
                Assert.Equal({"佐藤", "鈴木", "×"}, {f1.teachername(1), f1.teachername(2), f1.teachername(3)})
 
-               ' The file dialog closed unanswered leaves its preset name, basicdata.txt in the working folder.
                WriteData("basicdata.txt", Basic("false", New Dictionary(Of Integer, String) From {{1, "国語"}}))
-               Using d As New Dialogs(DialogResult.Cancel, DialogResult.OK)
+               Using d = Answering("basicdata.txt")
                    Forms.Form3.Button20.PerformClick()
                    Assert.Contains("確認", d.Captions)
                End Using
@@ -63,7 +62,7 @@ Public Class SettingsTests
                Box(2).Text = "社会"
                Box(44).Text = "佐藤"
                Box(266).Text = "999"
-               Using d As New Dialogs()
+               Using Answering("Data/basicdata.txt")
                    Forms.Form3.Button21.PerformClick()
                End Using
                Assert.Equal(old, File.ReadAllText("Data/basicdatabackup.txt"))
@@ -74,6 +73,10 @@ Public Class SettingsTests
                Box(2).Text = "x"
                Box(44).Text = ""
                Box(266).Text = ""
+               ' Cancelled in the file dialog, the save leaves the file as it was.
+               Using New Dialogs(DialogResult.Cancel)
+                   Forms.Form3.Button21.PerformClick()
+               End Using
                Forms.Form3.BasicdataRead()
                Assert.Equal({"社会", "佐藤", "999"}, {Box(2).Text, Box(44).Text, Box(266).Text})
            End Sub)

@@ -27,6 +27,12 @@ Public Class ViewTests
                Assert.Equal("×", f1.cellabsence(2, 1))
                f1.Button10.PerformClick()
                Assert.Equal({"数", "英", "国"}, {f1.cellsubject(1, 2), f1.cellsubject(2, 2), f1.cellsubject(15, 2)})
+               ' データ反映 takes the cleared screen in, unsaved.
+               Forms.Form7.Button1.PerformClick()
+               Using New Dialogs(DialogResult.No)
+                   Forms.Form7.Button7.PerformClick()
+               End Using
+               Assert.Equal("・", f1.cellabsence(2, 1))
            End Sub)
     End Sub
 
@@ -96,6 +102,20 @@ Public Class ViewTests
                f14.Button2.PerformClick()
                Assert.Equal({"数", "英"}, {f1.cellsubject(2, 1), f1.cellsubject(3, 1)})
                Assert.Equal("1-1数", Forms.Form8.DataGridView1.Rows(3).Cells(3).Value)
+               ' Ten swaps can be undone, and no more: the eleventh undo does nothing.
+               Dim kept = {f1.cellsubject(3, 1), f1.cellsubject(4, 1)}
+               swap(2, 2, 3)
+               For n = 1 To 10
+                   swap(2, 4, 5)
+               Next
+               For n = 1 To 11
+                   f14.Button2.PerformClick()
+               Next
+               Assert.Equal(kept, {f1.cellsubject(3, 1), f1.cellsubject(4, 1)})
+               ' Friday period 7 (column 36) swaps too.
+               Dim fri = {f1.cellsubject(29, 1), f1.cellsubject(35, 1)}
+               swap(2, 30, 36)
+               Assert.Equal(fri.Reverse(), {f1.cellsubject(29, 1), f1.cellsubject(35, 1)})
                ' A class below the number of teachers swaps too.
                swap(10, 2, 3)
                Dim f8 = Forms.Form8
