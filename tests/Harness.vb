@@ -101,19 +101,18 @@ Friend Module Harness
 
         Private Sub Tick(sender As Object, e As EventArgs)
             ' Only the newest modal window: a question over a file dialog (replace the file?) comes first.
-            For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.Modal).Reverse().Take(1).ToList()
-                If f.Modal Then
-                    Captions.Add(f.Text)
-                    Dim box = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                    If box IsNot Nothing And FileNames.Count > 0 Then
-                        box.Text = Path.GetFullPath(FileNames.Dequeue())
-                        ' Clicked after this tick, so that a question it raises is answered by the next one.
-                        f.BeginInvoke(New Action(AddressOf f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" Or b.Text = "Open").PerformClick))
-                    Else
-                        f.DialogResult = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
-                    End If
+            Dim f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(o) o.Modal)
+            If f IsNot Nothing Then
+                Captions.Add(f.Text)
+                Dim box = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                If box IsNot Nothing And FileNames.Count > 0 Then
+                    box.Text = Path.GetFullPath(FileNames.Dequeue())
+                    ' Clicked after this tick, so that a question it raises is answered by the next one.
+                    f.BeginInvoke(New Action(AddressOf f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" Or b.Text = "Open").PerformClick))
+                Else
+                    f.DialogResult = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
                 End If
-            Next
+            End If
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
