@@ -594,4 +594,9 @@ Partial Class Form1
     Friend WithEvents Button10 As Button
     Friend WithEvents CheckBox1 As CheckBox
     Friend WithEvents Button11 As Button
+
+    ''' <summary>
+    ''' Button13 is Public, so code outside this assembly can reach it, unlike the Friend controls.
+    ''' </summary>
+    Public WithEvents Button13 As Button
 End Class
