@@ -181,7 +181,7 @@ Public Class Form16
             SR = New StreamReader(rfilename1, System.Text.Encoding.GetEncoding("utf-8"))
             ' If the file is missing, as on first start, the message is shown and both boxes keep
             ' their designer value of "1".
-            Dim ld = SR.ReadLine.Split(CChar(",")) '1行読み込む
+            Dim ld = SR.ReadLine.Split(","c) '1行読み込む
             Dim filename As String
             filename = ld(0)
             Dim i As Integer = 1
@@ -380,7 +380,7 @@ Public Class Form16
         Try
             'StreamReader の新しいインスタンスを生成する
             SR = New StreamReader(ofd.FileName, System.Text.Encoding.GetEncoding("utf-8"))
-            Dim ld = SR.ReadLine.Split(CChar(",")) '1行読み込む
+            Dim ld = SR.ReadLine.Split(","c) '1行読み込む
             Dim filename As String
             ' Field 0 is the timestamp or "初期化" header and is skipped.
             filename = ld(0)
@@ -625,18 +625,18 @@ Public Class Form16
     End Sub
 
     Private Sub TextBox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox1.KeyPress
-        If (e.KeyChar < CChar("0") OrElse CChar("9") < e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back Then
+        If (e.KeyChar < "0"c OrElse "9"c < e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub TextBox2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox2.KeyPress
-        If (e.KeyChar < CChar("0") OrElse CChar("9") < e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back Then
+        If (e.KeyChar < "0"c OrElse "9"c < e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
     Private Sub TextBox3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox3.KeyPress
-        If (e.KeyChar < CChar("0") OrElse CChar("9") < e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back Then
+        If (e.KeyChar < "0"c OrElse "9"c < e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
@@ -700,7 +700,7 @@ Public Class Form16
     End Sub
     'GroupBox6に入力する
     Private Sub TextBox4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox4.KeyPress
-        If (e.KeyChar < CChar("0") OrElse CChar("9") < e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back Then
+        If (e.KeyChar < "0"c OrElse "9"c < e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub

@@ -50,8 +50,7 @@ Public Class Form26
 
             ' Row 0 is a thin spacer and row 1 holds the subject names; class rows start at 2.
             DataGridView1.Rows(0).Height = 10
-            ' 11 * 21 / 11 evaluates to 21.
-            DataGridView1.Rows(1).Height = 11 * 21 / 11
+            DataGridView1.Rows(1).Height = 21
             For i = 2 To 22 - hyouji
                 DataGridView1.Columns(i).Width = width
             Next

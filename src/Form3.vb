@@ -81,14 +81,14 @@ Partial Public Class Form3
                     ' Lookup is by control name among the form's direct controls. A missing
                     ' TextBoxN gives Nothing, and a line that is too short runs past the array;
                     ' either way the Catch ends the load and the boxes filled so far stay changed.
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
             If values(i1) = "学級" Then
                 i1 += 1
                 For i2 As Integer = 101 To 124
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -96,7 +96,7 @@ Partial Public Class Form3
             If values(i1) = "教員" Then
                 i1 += 1
                 For i2 As Integer = 44 To 100
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -104,7 +104,7 @@ Partial Public Class Form3
             If values(i1) = "教室" Then
                 i1 += 1
                 For i2 As Integer = 24 To 43
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -112,7 +112,7 @@ Partial Public Class Form3
             If values(i1) = "2年教科" Then
                 i1 += 1
                 For i2 As Integer = 126 To 148
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -120,7 +120,7 @@ Partial Public Class Form3
             If values(i1) = "3年教科" Then
                 i1 += 1
                 For i2 As Integer = 149 To 171
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -128,7 +128,7 @@ Partial Public Class Form3
             If values(i1) = "自動固定" Then
                 i1 += 1
                 For i2 As Integer = 172 To 177
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -137,18 +137,18 @@ Partial Public Class Form3
             If values(i1) = "同教科処理" Then
                 i1 += 1
                 For i2 As Integer = 178 To 189
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
                 For i2 As Integer = 190 To 201
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
             If values(i1) = "集計処理" Then
                 i1 += 1
                 For i2 As Integer = 202 To 221
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -156,7 +156,7 @@ Partial Public Class Form3
             If values(i1) = "1年" Then
                 i1 += 1
                 For i2 As Integer = 222 To 236
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -164,7 +164,7 @@ Partial Public Class Form3
             If values(i1) = "2年" Then
                 i1 += 1
                 For i2 As Integer = 237 To 251
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -172,7 +172,7 @@ Partial Public Class Form3
             If values(i1) = "3年" Then
                 i1 += 1
                 For i2 As Integer = 252 To 266
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -246,14 +246,14 @@ Partial Public Class Form3
             If values(i1) = "1年教科" Then
                 i1 += 1
                 For i2 As Integer = 1 To 23
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
             If values(i1) = "学級" Then
                 i1 += 1
                 For i2 As Integer = 101 To 124
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -261,7 +261,7 @@ Partial Public Class Form3
             If values(i1) = "教員" Then
                 i1 += 1
                 For i2 As Integer = 44 To 100
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -269,7 +269,7 @@ Partial Public Class Form3
             If values(i1) = "教室" Then
                 i1 += 1
                 For i2 As Integer = 24 To 43
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -277,7 +277,7 @@ Partial Public Class Form3
             If values(i1) = "2年教科" Then
                 i1 += 1
                 For i2 As Integer = 126 To 148
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -285,7 +285,7 @@ Partial Public Class Form3
             If values(i1) = "3年教科" Then
                 i1 += 1
                 For i2 As Integer = 149 To 171
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -293,7 +293,7 @@ Partial Public Class Form3
             If values(i1) = "自動固定" Then
                 i1 += 1
                 For i2 As Integer = 172 To 177
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -301,25 +301,25 @@ Partial Public Class Form3
             If values(i1) = "同教科処理" Then
                 i1 += 1
                 For i2 As Integer = 178 To 189
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
                 For i2 As Integer = 190 To 201
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
             If values(i1) = "集計処理" Then
                 i1 += 1
                 For i2 As Integer = 202 To 221
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
             If values(i1) = "1年" Then
                 i1 += 1
                 For i2 As Integer = 222 To 236
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -327,7 +327,7 @@ Partial Public Class Form3
             If values(i1) = "2年" Then
                 i1 += 1
                 For i2 As Integer = 237 To 251
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -335,7 +335,7 @@ Partial Public Class Form3
             If values(i1) = "3年" Then
                 i1 += 1
                 For i2 As Integer = 252 To 266
-                    CType(Me.Controls("TextBox" + i2.ToString), TextBox).Text = values(i1)
+                    Me.Controls("TextBox" + i2.ToString).Text = values(i1)
                     i1 += 1
                 Next
             End If
@@ -408,55 +408,55 @@ Partial Public Class Form3
             ' which read fields only by position.
             streamWriter.Write("1年教科,")
             For i1 As Integer = 1 To 23
-                streamWriter.Write(CType(Me.Controls("TextBox" + i1.ToString), TextBox).Text + ",")
+                streamWriter.Write(Me.Controls("TextBox" + i1.ToString).Text + ",")
             Next
             streamWriter.Write("学級,")
             For i1 As Integer = 101 To 124
-                streamWriter.Write(CType(Me.Controls("TextBox" + i1.ToString), TextBox).Text + ",")
+                streamWriter.Write(Me.Controls("TextBox" + i1.ToString).Text + ",")
             Next
             streamWriter.Write("教員,")
             For i1 As Integer = 44 To 100
-                streamWriter.Write(CType(Me.Controls("TextBox" + i1.ToString), TextBox).Text + ",")
+                streamWriter.Write(Me.Controls("TextBox" + i1.ToString).Text + ",")
             Next
             streamWriter.Write("教室,")
             For i1 As Integer = 24 To 43
-                streamWriter.Write(CType(Me.Controls("TextBox" + i1.ToString), TextBox).Text + ",")
+                streamWriter.Write(Me.Controls("TextBox" + i1.ToString).Text + ",")
             Next
             streamWriter.Write("2年教科,")
             For i1 As Integer = 126 To 148
-                streamWriter.Write(CType(Me.Controls("TextBox" + i1.ToString), TextBox).Text + ",")
+                streamWriter.Write(Me.Controls("TextBox" + i1.ToString).Text + ",")
             Next
             streamWriter.Write("3年教科,")
             For i1 As Integer = 149 To 171
-                streamWriter.Write(CType(Me.Controls("TextBox" + i1.ToString), TextBox).Text + ",")
+                streamWriter.Write(Me.Controls("TextBox" + i1.ToString).Text + ",")
             Next
             streamWriter.Write("自動固定,")
             For i1 As Integer = 172 To 177
-                streamWriter.Write(CType(Me.Controls("TextBox" + i1.ToString), TextBox).Text + ",")
+                streamWriter.Write(Me.Controls("TextBox" + i1.ToString).Text + ",")
             Next
 
             streamWriter.Write("同教科処理,")
             For i1 As Integer = 178 To 189
-                streamWriter.Write(CType(Me.Controls("TextBox" + i1.ToString), TextBox).Text + ",")
+                streamWriter.Write(Me.Controls("TextBox" + i1.ToString).Text + ",")
             Next
             For i1 As Integer = 190 To 201
-                streamWriter.Write(CType(Me.Controls("TextBox" + i1.ToString), TextBox).Text + ",")
+                streamWriter.Write(Me.Controls("TextBox" + i1.ToString).Text + ",")
             Next
             streamWriter.Write("集計処理,")
             For i1 As Integer = 202 To 221
-                streamWriter.Write(CType(Me.Controls("TextBox" + i1.ToString), TextBox).Text + ",")
+                streamWriter.Write(Me.Controls("TextBox" + i1.ToString).Text + ",")
             Next
             streamWriter.Write("1年,")
             For i1 As Integer = 222 To 236
-                streamWriter.Write(CType(Me.Controls("TextBox" + i1.ToString), TextBox).Text + ",")
+                streamWriter.Write(Me.Controls("TextBox" + i1.ToString).Text + ",")
             Next
             streamWriter.Write("2年,")
             For i1 As Integer = 237 To 251
-                streamWriter.Write(CType(Me.Controls("TextBox" + i1.ToString), TextBox).Text + ",")
+                streamWriter.Write(Me.Controls("TextBox" + i1.ToString).Text + ",")
             Next
             streamWriter.Write("3年,")
             For i1 As Integer = 252 To 266
-                streamWriter.Write(CType(Me.Controls("TextBox" + i1.ToString), TextBox).Text + ",")
+                streamWriter.Write(Me.Controls("TextBox" + i1.ToString).Text + ",")
             Next
 
 

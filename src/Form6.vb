@@ -18,14 +18,14 @@ Partial Public Class Form6
         ' with heis 2 reads column 13.
         For heis = 1 To 4
             For konm = 1 To 28
-                Form1.grade3(1, konm, heis) = CStr(DataGridView1.Rows(konm + 1).Cells(heis + 1).Value)
-                Form1.grade3(2, konm, heis) = CStr(DataGridView1.Rows(konm + 1).Cells(heis + 6).Value)
-                Form1.grade3(3, konm, heis) = CStr(DataGridView1.Rows(konm + 1).Cells(heis + 11).Value)
-                Form1.grade3(4, konm, heis) = CStr(DataGridView1.Rows(konm + 1).Cells(heis + 16).Value)
-                Form1.grade3(5, konm, heis) = CStr(DataGridView1.Rows(konm + 1).Cells(heis + 21).Value)
-                Form1.grade3(6, konm, heis) = CStr(DataGridView1.Rows(konm + 1).Cells(heis + 26).Value)
-                Form1.grade3(7, konm, heis) = CStr(DataGridView1.Rows(konm + 1).Cells(heis + 31).Value)
-                Form1.grade3(8, konm, heis) = CStr(DataGridView1.Rows(konm + 1).Cells(heis + 36).Value)
+                Form1.grade3(1, konm, heis) = DataGridView1.Rows(konm + 1).Cells(heis + 1).Value
+                Form1.grade3(2, konm, heis) = DataGridView1.Rows(konm + 1).Cells(heis + 6).Value
+                Form1.grade3(3, konm, heis) = DataGridView1.Rows(konm + 1).Cells(heis + 11).Value
+                Form1.grade3(4, konm, heis) = DataGridView1.Rows(konm + 1).Cells(heis + 16).Value
+                Form1.grade3(5, konm, heis) = DataGridView1.Rows(konm + 1).Cells(heis + 21).Value
+                Form1.grade3(6, konm, heis) = DataGridView1.Rows(konm + 1).Cells(heis + 26).Value
+                Form1.grade3(7, konm, heis) = DataGridView1.Rows(konm + 1).Cells(heis + 31).Value
+                Form1.grade3(8, konm, heis) = DataGridView1.Rows(konm + 1).Cells(heis + 36).Value
             Next
         Next
 

@@ -150,12 +150,12 @@ Public Class Form7
         ' Swapping makes co1<=co2 and ro1<=ro2 whatever direction the drag went, so the
         ' Button2/Button3 loops run forward.
         If co1 > co2 Then
-            Dim temp As String = co2
+            Dim temp As Integer = co2
             co2 = co1
             co1 = temp
         End If
         If ro1 > ro2 Then
-            Dim temp As String = ro2
+            Dim temp As Integer = ro2
             ro2 = ro1
             ro1 = temp
         End If
@@ -357,7 +357,7 @@ Public Class Form7
             reader = New System.IO.StreamReader(openFileDialog.FileName, System.Text.Encoding.GetEncoding("utf-8"))
             ' Only the first line is read; an empty file gives Nothing here and the exception is
             ' reported below.
-            Dim str() = reader.ReadLine.Split(",")
+            Dim str() = reader.ReadLine.Split(","c)
             '一行目取得(現在時刻、講師数)
             Dim tn As String = str(0)
             ' Rows come from the count in the file, not Form1.num; a larger count fails on Rows(i)
