@@ -6,15 +6,13 @@ Partial Public Class Form1
 
         'セルの選択依頼
 
-        Dim r, r2 As Integer
-        Dim c, c2 As Integer
+        Dim r As Integer
+        Dim c As Integer
         '定型セルコピー準備
-        r2 = ro2
         ' The old subjects and colors are copied out before the same range is overwritten below.
         ' Reversing these two loops would save the new text instead.
-        For r = ro1 To r2   '抜き出し範囲
-            c2 = co2
-            For c = co1 To c2
+        For r = ro1 To ro2   '抜き出し範囲
+            For c = co1 To co2
                 '全数字・文字列コピー準備
                 temp1(c, r) = cellsubject(c - 1, r - 1)
                 temp2(c, r) = cellcolor(c - 1, r - 1)
@@ -153,9 +151,8 @@ Partial Public Class Form1
         Dim writestr As String
         writestr = Now.ToString("yyyy/MM/dd HH:mm:ss")
         Dim Sr As System.IO.StreamWriter = Nothing
-        Dim S As String = System.IO.Path.GetFullPath(".\Data\AutoBackup\AutoBackup01.txt")
         Try
-            Sr = New System.IO.StreamWriter(S, False, System.Text.Encoding.GetEncoding("utf-8"))
+            Sr = New System.IO.StreamWriter(S1, False, System.Text.Encoding.GetEncoding("utf-8"))
 
             Sr.Write(writestr & ",")
 
@@ -279,8 +276,7 @@ Partial Public Class Form1
 
             'CVS解析
             Dim Alltext As String = sr.ReadLine
-            Dim Line1() As Char = {","c}
-            Dim S2() As String = Alltext.Split(Line1)
+            Dim S2() As String = Alltext.Split(","c)
 
             Dim cellremain As Integer
             cellremain = 1
@@ -348,13 +344,11 @@ Partial Public Class Form1
     End Sub
 
     Public Sub Copywork()
-        Dim r, r2 As Integer
-        Dim c, c2 As Integer
+        Dim r As Integer
+        Dim c As Integer
         '定型セルコピー準備
-        r2 = ro2
-        For r = ro1 To r2   '抜き出し範囲
-            c2 = co2
-            For c = co1 To c2
+        For r = ro1 To ro2   '抜き出し範囲
+            For c = co1 To co2
                 '全数字・文字列コピー準備
                 temp1(c, r) = cellsubject(c - 1, r - 1)
                 temp2(c, r) = cellcolor(c - 1, r - 1)
@@ -610,8 +604,7 @@ Partial Public Class Form1
         Next
 
         '降順計算
-        Dim z = (From x In teacherhours Distinct Order By x Descending Select x).ToList
-        Dim y = z.ToArray
+        Dim y = (From x In teacherhours Distinct Order By x Descending Select x).ToArray
         For i = 1 To num
             teacherhoursnum(i) = Array.IndexOf(y, teacherhours(i)) + 1
         Next

@@ -42,13 +42,13 @@ Public Class Form13
         DataGridView1.RowHeadersVisible = False
 
         '曜日入力
-        Dim week() As String = New String() {"1", "2", "3", "4", "5", "6", "7"}
+        Dim timesymbol() As String = New String() {"1", "2", "3", "4", "5", "6", "7"}
 
         For p As Integer = 0 To 6
             For q As Integer = 0 To 4
                 ' Period numbers 1 to 7 repeat for each of the five days; for example, day 2,
-                ' period 3 goes in column 3 + 7 = 10.
-                DataGridView1.Rows(1).Cells(p + 2 + q * 7).Value = week(p)
+                ' period 3 goes in column 2 + 2 + 7 = 11.
+                DataGridView1.Rows(1).Cells(p + 2 + q * 7).Value = timesymbol(p)
             Next
         Next
 
@@ -109,7 +109,7 @@ Public Class Form13
 
         For i8 = 1 To 24
             For i2 = 1 To 35
-                ' Slot i, class j is shown at row j + 1, column i + 1.
+                ' Slot i2, class i8 is shown at row i8 + 1, column i2 + 1.
                 DataGridView1.Rows(i8 + 1).Cells(i2 + 1).Value = Form1.cellsubject(i2, i8)
                 If Form1.cellcolor(i2, i8) = 3 Then DataGridView1.Rows(i8 + 1).Cells(i2 + 1).Style.ForeColor = Color.Red Else DataGridView1.Rows(i8 + 1).Cells(i2 + 1).Style.ForeColor = Color.Black
             Next

@@ -330,7 +330,6 @@ Public Class Form14
             ' When both teachers are the same, only one name and one list are shown.
             If Form1.cellteach1(co1 - 1, ro1 - 1) = Form1.cellteach2(co1 - 1, ro1 - 1) Then '（代表者左・副担当右）
                 Dim s1 As String = ""
-                Dim s2 As String = ""
                 Label2.Text = Form1.cellteach1(co1 - 1, ro1 - 1)
 
                 '同教員の授業クラス表示
@@ -425,19 +424,19 @@ Public Class Form14
         '重複データ表示  
         For i = 1 To Form1.num
             For j = 1 To 35
-                Dim kk As Single
+                Dim fontsize As Single
                 If Form1.cellteachersubject(j, i) = "" Then
-                    kk = 8
+                    fontsize = 8
                 Else
                     ' Shrinks the font to fit the 42 px column: 7 characters give 6 pt. Five or
                     ' fewer characters are capped at 8 pt, as is an empty cell, which also avoids
                     ' dividing by zero.
-                    kk = 42 / Form1.cellteachersubject(j, i).Length
-                    If kk > 8 Then
-                        kk = 8
+                    fontsize = 42 / Form1.cellteachersubject(j, i).Length
+                    If fontsize > 8 Then
+                        fontsize = 8
                     End If
                 End If
-                Form8.DataGridView1.Rows(i + 1).Cells(j + 1).Style.Font = New Font("MS UI Gothic", kk, FontStyle.Regular)
+                Form8.DataGridView1.Rows(i + 1).Cells(j + 1).Style.Font = New Font("MS UI Gothic", fontsize, FontStyle.Regular)
                 Form8.DataGridView1.Rows(i + 1).Cells(j + 1).Value = Form1.cellteachersubject(j, i)
             Next
         Next
@@ -557,7 +556,6 @@ Public Class Form14
             Label10.Text = Form1.cellsubject(co2 - 1, ro2 - 1)
             If Form1.cellteach1(co2 - 1, ro2 - 1) = Form1.cellteach2(co2 - 1, ro2 - 1) Then
                 Dim s1 As String = ""
-                Dim s2 As String = ""
                 Label6.Text = Form1.cellteach1(co2 - 1, ro2 - 1)
 
                 '同教員の授業クラス表示

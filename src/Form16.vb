@@ -27,8 +27,7 @@ Public Class Form16
             Dim i As Integer
             ' Columns: 0 ID, 1 class name, 2–15 subjects 1–14, 16 total, 17 onward subjects 15 to
             ' 20 minus hyouji. With hyouji = 0 that is 22 data columns.
-            Dim iend As Integer = 22 - hyouji
-            For i = 1 To iend
+            For i = 1 To 22 - hyouji
                 dt.Columns.Add(i.ToString())
             Next i
             'データを入れる
@@ -175,15 +174,12 @@ Public Class Form16
         ' テキストファイルの内容をStreamReaderで読み込む
         Dim SR As StreamReader = Nothing
         Dim rfilename1 = System.IO.Path.GetFullPath(".\Data\LastTime\Form16LastBackup01.txt")
-        Dim ofdDef As New OpenFileDialog
         Try
             'StreamReader の新しいインスタンスを生成する
             SR = New StreamReader(rfilename1, System.Text.Encoding.GetEncoding("utf-8"))
             ' If the file is missing, as on first start, the message is shown and both boxes keep
             ' their designer value of "1".
             Dim ld = SR.ReadLine.Split(","c) '1行読み込む
-            Dim filename As String
-            filename = ld(0)
             Dim i As Integer = 1
             TextBox1.Text = ld(i)
             i += 1
@@ -237,9 +233,8 @@ Public Class Form16
             Dim j As Integer
             For i = 1 To 24
                 For j = 1 To 21
-                    Dim cellValue1 As Object = DataGridView1.Rows(i + 1).Cells(j + 1).Value
                     Dim intValue1 As Integer
-                    Integer.TryParse(Convert.ToString(cellValue1), intValue1)
+                    Integer.TryParse(Convert.ToString(DataGridView1.Rows(i + 1).Cells(j + 1).Value), intValue1)
                     ' Grid column j+1 goes to cudata index j, so index 15 holds the total column
                     ' and indexes 16–21 hold subjects 15–20; blank or non-numeric cells are stored
                     ' as 0.
@@ -334,7 +329,6 @@ Public Class Form16
         End If
 
         'テキストファイルに内容を書き込む
-        Dim nowtime = "初期化"
         Dim SW As StreamWriter = Nothing
         Dim gename As String = Path.GetFullPath(".\Data\RealTotal\CumulativeTotal\")
         Dim SF1 As New System.Windows.Forms.SaveFileDialog
@@ -350,7 +344,7 @@ Public Class Form16
             'StreamWriterインスタンスを生成する（UTF-8版）
             SW = New StreamWriter(SF1.FileName, False, System.Text.Encoding.GetEncoding("utf-8"))
             'テキストを書き込む
-            SW.Write(nowtime & ",")
+            SW.Write("初期化" & ",")
             ' Writes the same 25,704-value layout with every value 0, so 累計呼び込み can still parse
             ' the file; the previous data survives as alldatabackup.
             Dim j, k, i As Integer
@@ -381,9 +375,7 @@ Public Class Form16
             'StreamReader の新しいインスタンスを生成する
             SR = New StreamReader(ofd.FileName, System.Text.Encoding.GetEncoding("utf-8"))
             Dim ld = SR.ReadLine.Split(","c) '1行読み込む
-            Dim filename As String
             ' Field 0 is the timestamp or "初期化" header and is skipped.
-            filename = ld(0)
             Dim i As Integer = 1
             Dim j, k, h As Integer
             For j = 0 To 50
@@ -730,8 +722,7 @@ Public Class Form16
                 DataGridView1.Item(xxxx, yyyy).Selected = True
             Next xxxx
         Next yyyy
-        Dim dataO As DataObject = DataGridView1.GetClipboardContent
-        Clipboard.SetDataObject(dataO)
+        Clipboard.SetDataObject(DataGridView1.GetClipboardContent)
         MessageBox.Show("全データをTextコピーしました。")
         DataGridView1.ClearSelection()
     End Sub

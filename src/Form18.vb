@@ -54,7 +54,7 @@ Public Class Form18
 
         'DateGridView1に列名を列数のパラメータとして列追加メソッドに渡すす(ID以降の列を追加)
         Dim dt As New DataTable()
-        Dim dower As Integer
+        Dim d As Integer
         Dim ordhi() As Integer
         ' 36 columns of 45 plus 23 gives 1643 pixels.
         DataGridView1.Width = 36 * haba + 23
@@ -160,15 +160,15 @@ Public Class Form18
                 ' Once one day overflows, all remaining days are rewritten as 1, 2, …, so the loop
                 ' can stop.
                 If ymd2(mdate) < ordhi(i + 1) Then
-                    For dower = 0 To 4 - i
-                        ordhi(i + 1 + dower) = dower + 1
+                    For d = 0 To 4 - i
+                        ordhi(i + 1 + d) = d + 1
                     Next
                     Exit For
                 End If
             Else
                 If ymd1(mdate) < ordhi(i + 1) Then
-                    For dower = 0 To 4 - i
-                        ordhi(i + 1 + dower) = dower + 1
+                    For d = 0 To 4 - i
+                        ordhi(i + 1 + d) = d + 1
                     Next
                     Exit For
                 End If
@@ -322,15 +322,14 @@ Public Class Form18
         haba = 45
         'DateGridView1に列名を列数のパラメータとして列追加メソッドに渡すす(ID以降の列を追加)
         Dim dt As New DataTable()
-        Dim woid, dpivot As Integer
+        Dim d As Integer
         Dim ordhi() As Integer
         DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         DataGridView1.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
 
         ' 31 columns of 45 plus 24 gives 1419 pixels.
-        woid = 31 * haba + 24
         DataGridView1.Height = 502
-        DataGridView1.Width = woid 'dg2の1行の高さ21*24+2=506 100 + 200
+        DataGridView1.Width = 31 * haba + 24 'dg2の1行の高さ21*24+2=506 100 + 200
 
         dt.Columns.Add("ID")
 
@@ -408,15 +407,15 @@ Public Class Form18
             ordhi(i + 1) = ordhi(1) + i
             If ydate Mod 4 = 0 Then
                 If ymd2(mdate) < ordhi(i + 1) Then
-                    For dpivot = 0 To 4 - i
-                        ordhi(i + 1 + dpivot) = dpivot + 1
+                    For d = 0 To 4 - i
+                        ordhi(i + 1 + d) = d + 1
                     Next
                     Exit For
                 End If
             Else
                 If ymd1(mdate) < ordhi(i + 1) Then
-                    For dpivot = 0 To 4 - i
-                        ordhi(i + 1 + dpivot) = dpivot + 1
+                    For d = 0 To 4 - i
+                        ordhi(i + 1 + d) = d + 1
                     Next
                     Exit For
                 End If
@@ -477,8 +476,7 @@ Public Class Form18
         Next
 
         ' Locks rows 1 to 26, the header and the three fixed groups of 8 classes.
-        Dim f As Integer = 25
-        For b = 0 To f
+        For b = 0 To 25
             DataGridView1.Rows(b + 1).Resizable = DataGridViewTriState.False
         Next
 
@@ -530,16 +528,13 @@ Public Class Form18
     Public Sub 縦短縮画面()
         haba = 45
         Dim dt As New DataTable()
-        Dim woid, takosa As Integer
         Dim ordhi() As Integer
         DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         DataGridView1.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
 
-        woid = 36 * haba + 23
+        DataGridView1.Width = 36 * haba + 23
         ' 18 pixels per row for cnum + 7 rows, plus 1; for example, cnum = 10 gives 307.
-        takosa = (Form1.cnum + 7) * 18 + 1
-        DataGridView1.Width = woid
-        DataGridView1.Height = takosa
+        DataGridView1.Height = (Form1.cnum + 7) * 18 + 1
 
         dt.Columns.Add("ID")
 
@@ -617,15 +612,15 @@ Public Class Form18
             ordhi(i + 1) = ordhi(1) + i
             If ydate Mod 4 = 0 Then
                 If ymd2(mdate) < ordhi(i + 1) Then
-                    For dupper = 0 To 4 - i
-                        ordhi(i + 1 + dupper) = dupper + 1
+                    For d = 0 To 4 - i
+                        ordhi(i + 1 + d) = d + 1
                     Next
                     Exit For
                 End If
             Else
                 If ymd1(mdate) < ordhi(i + 1) Then
-                    For dupper = 0 To 4 - i
-                        ordhi(i + 1 + dupper) = dupper + 1
+                    For d = 0 To 4 - i
+                        ordhi(i + 1 + d) = d + 1
                     Next
                     Exit For
                 End If
@@ -739,16 +734,13 @@ Public Class Form18
     Public Sub 縦横短縮画面()
         haba = 45
         Dim dt As New DataTable()
-        Dim woid, takosa As Integer
         Dim ordhi() As Integer
 
         DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         DataGridView1.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
 
-        woid = 31 * haba + 24
-        takosa = (Form1.cnum + 7) * 18 + 1
-        DataGridView1.Width = woid
-        DataGridView1.Height = takosa
+        DataGridView1.Width = 31 * haba + 24
+        DataGridView1.Height = (Form1.cnum + 7) * 18 + 1
 
         dt.Columns.Add("ID")
 
@@ -822,15 +814,15 @@ Public Class Form18
             ordhi(i + 1) = ordhi(1) + i
             If ydate Mod 4 = 0 Then
                 If ymd2(mdate) < ordhi(i + 1) Then
-                    For dupper = 0 To 4 - i
-                        ordhi(i + 1 + dupper) = dupper + 1
+                    For d = 0 To 4 - i
+                        ordhi(i + 1 + d) = d + 1
                     Next
                     Exit For
                 End If
             Else
                 If ymd1(mdate) < ordhi(i + 1) Then
-                    For dupper = 0 To 4 - i
-                        ordhi(i + 1 + dupper) = dupper + 1
+                    For d = 0 To 4 - i
+                        ordhi(i + 1 + d) = d + 1
                     Next
                     Exit For
                 End If

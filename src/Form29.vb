@@ -9,9 +9,9 @@ Public Class Form29
             Me.Height = 75 + Form1.num * 18 + 60
             ' This is 31 × 45 + 24 = 1419. It covers the ID column (20), the name column (45) and
             ' 30 period columns.
-            Dim DataGridViewWidht As Integer = 31 * haba + 20 + 4
-            Me.DataGridView1.Width = DataGridViewWidht
-            Me.PictureBox1.Width = DataGridViewWidht
+            Dim DataGridViewWidth As Integer = 31 * haba + 20 + 4
+            Me.DataGridView1.Width = DataGridViewWidth
+            Me.PictureBox1.Width = DataGridViewWidth
 
             'セルの高さの特定
             Me.DataGridView1.Height = 75 + Form1.num * 18
@@ -64,13 +64,13 @@ Public Class Form29
             Me.DataGridView1.RowHeadersVisible = False
             '日付
 
-            Dim dates As String() = New String() {"1", "2", "3", "4", "5", "6", "7"}
+            Dim timesymbol As String() = New String() {"1", "2", "3", "4", "5", "6", "7"}
             For i = 0 To 5
                 For k = 0 To 4
                     With Me.DataGridView1
                         ' Row 1 holds the period numbers. For example, k=1 and i=0 writes "1" into
                         ' cell 8, the first period of day 2.
-                        .Rows(1).Cells(i + 2 + k * 6).Value = dates(i)
+                        .Rows(1).Cells(i + 2 + k * 6).Value = timesymbol(i)
                         .Rows(1).Cells(i + 2 + k * 6).Style.Alignment = DataGridViewContentAlignment.MiddleCenter
                     End With
                 Next k
@@ -132,8 +132,7 @@ Public Class Form29
                     ' no colour. For example, slot 8 (day 2, period 1) goes to cell 8 and slot 15
                     ' goes to cell 14.
                     If Form1.cellabsence(i, x) = "×" Then
-                        Dim num As Integer = i
-                        Select Case num
+                        Select Case i
                             Case 1 To 6
                                 Me.DataGridView1.Rows(x + 1).Cells(i + 1).Style.BackColor = Color.LightPink
                             Case 8 To 13
@@ -151,8 +150,7 @@ Public Class Form29
 
             '画面コピーの場合
             Dim DataBmp As New Bitmap(DataGridView1.Width, DataGridView1.Height)
-            Dim rect = New Rectangle(0, 0, DataGridView1.Width, DataGridView1.Height)
-            DataGridView1.DrawToBitmap(DataBmp, rect)
+            DataGridView1.DrawToBitmap(DataBmp, New Rectangle(0, 0, DataGridView1.Width, DataGridView1.Height))
 
             '最終的にフォーム上に描画するためのグラフ化
             Dim g As Graphics = Graphics.FromImage(canvas)
@@ -219,10 +217,10 @@ Public Class Form29
 
             Me.DataGridView1.RowHeadersVisible = False
 
-            Dim dates As String() = New String() {"1", "2", "3", "4", "5", "6", "7"}
+            Dim timesymbol As String() = New String() {"1", "2", "3", "4", "5", "6", "7"}
             For z = 0 To 6
                 For i = 0 To 4
-                    Me.DataGridView1.Rows(1).Cells(z + 2 + i * 7).Value = dates(z)
+                    Me.DataGridView1.Rows(1).Cells(z + 2 + i * 7).Value = timesymbol(z)
                     Me.DataGridView1.Rows(1).Cells(z + 2 + i * 7).Style.Alignment = DataGridViewContentAlignment.MiddleCenter
                 Next
             Next
@@ -280,8 +278,7 @@ Public Class Form29
             '画面をコピーする場合
 
             Dim DataBmp As New Bitmap(DataGridView1.Width, DataGridView1.Height)
-            Dim rect = New Rectangle(0, 0, DataGridView1.Width, DataGridView1.Height)
-            DataGridView1.DrawToBitmap(DataBmp, rect)
+            DataGridView1.DrawToBitmap(DataBmp, New Rectangle(0, 0, DataGridView1.Width, DataGridView1.Height))
 
             '最終的にフォーム上に描画するためのグラフ化
             Dim g As Graphics = Graphics.FromImage(canvas)
@@ -332,8 +329,7 @@ Public Class Form29
 
         ' Only selected cells go into the clipboard content, so the selection loop above must run
         ' first.
-        Dim data As DataObject = DataGridView1.GetClipboardContent()
-        System.Windows.Forms.Clipboard.SetDataObject(data)
+        System.Windows.Forms.Clipboard.SetDataObject(DataGridView1.GetClipboardContent())
         MessageBox.Show("全データをTextコピーしました。")
         ' Clears the selection so the forced highlight does not stay on screen.
         DataGridView1.ClearSelection()

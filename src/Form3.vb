@@ -42,8 +42,6 @@ Partial Public Class Form3
         ' relative to that directory rather than the program folder.
         filePath = System.IO.Path.GetFullPath(".\Data\basicdata.txt")
 
-        Dim openFileDialog1 As New OpenFileDialog
-
         Dim sr As StreamReader
         sr = Nothing
         Try
@@ -67,7 +65,6 @@ Partial Public Class Form3
             TextBox125.Text = "AUTO"
 
             '分割された値をコントロールに設定する
-            Dim Basic_y As String = values(1)
             ' Fields 0 and 1 are the mode flag and the save timestamp, so section data starts at
             ' index 2. Each section is a marker followed by a fixed number of values, and i1 steps
             ' past the marker and then once per value, so these counts must match the save routine

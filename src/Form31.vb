@@ -58,7 +58,6 @@ Public Class Form31
     Private isSelecting As Boolean = False
     Private selectRect As Rectangle
     Private selectRectb As Rectangle
-    Private srcRect As Rectangle
 
 #Region "数値のみ"
     ''' <summary>
@@ -380,12 +379,11 @@ Public Class Form31
     ''' positive size. For example, (100, 50) and (40, 80) give X 40, Y 50, width 60 and height 30.
     ''' </summary>
     Private Function GetRectangle(ByVal p1 As Point, ByVal p2 As Point) As Rectangle
-        Dim RectangleS = New Rectangle(
+        Return New Rectangle(
             Math.Min(p1.X, p2.X),
             Math.Min(p1.Y, p2.Y),
             Math.Abs(p1.X - p2.X),
             Math.Abs(p1.Y - p2.Y))
-        Return RectangleS
     End Function
 
     Private Sub PictureBox1_MouseUp(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseUp
@@ -456,9 +454,8 @@ Public Class Form31
             Dim initialPath As String = Path.GetFullPath(".\Data\PrintImageData\")
 
             Dim sfd As New SaveFileDialog()
-            Dim str01 As String = TextBox17.Text
             ' The dialog opens with the folder plus the name from TextBox17 already filled in.
-            sfd.FileName = initialPath + str01
+            sfd.FileName = initialPath + TextBox17.Text
             sfd.InitialDirectory = initialPath
             sfd.Title = "保存するファイルを選択してください"
 
@@ -478,8 +475,7 @@ Public Class Form31
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
         Dim initialPath As String = Path.GetFullPath(".\Data\PrintImageData\")
         Dim defD As New OpenFileDialog()
-        Dim str01 As String = TextBox18.Text
-        defD.FileName = initialPath + str01
+        defD.FileName = initialPath + TextBox18.Text
         defD.InitialDirectory = initialPath
         defD.Title = "呼び込むファイルを選択してください"
 
@@ -529,17 +525,14 @@ Public Class Form31
             MessageBox.Show(s1 + "ファイルがありません")
             Exit Sub
         End If
-        ' Here g is an Image that hides the preview Graphics field; nothing in this method draws
-        ' on the preview.
-        Dim g As Image = Image.FromFile(s1)
+        Dim orgImg As Image = Image.FromFile(s1)
         x5 = Integer.Parse(TextBox19.Text)
         y5 = Integer.Parse(TextBox20.Text)
         w5 = Integer.Parse(TextBox21.Text)
         h5 = Integer.Parse(TextBox22.Text)
         ' Area 5 on the canvas: the preview defaults 0, 0, 200, 20 become 0, 0, 400, 40.
-        srcRect = New Rectangle(x5 * 2, y5 * 2, w5 * 2, h5 * 2)
-        gc.DrawImage(g, srcRect)
-        g.Dispose()
+        gc.DrawImage(orgImg, New Rectangle(x5 * 2, y5 * 2, w5 * 2, h5 * 2))
+        orgImg.Dispose()
 
     End Sub
 
@@ -590,8 +583,7 @@ Public Class Form31
     Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
         Dim initialPath As String = Path.GetFullPath(".\Data\PrintImageData\")
         Dim defD As New OpenFileDialog()
-        Dim str01 As String = TextBox23.Text
-        defD.FileName = initialPath + str01
+        defD.FileName = initialPath + TextBox23.Text
         defD.InitialDirectory = initialPath
         defD.Title = "呼び込むファイルを選択してください"
 
@@ -672,8 +664,7 @@ Public Class Form31
     Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
         Dim initialPath As String = Path.GetFullPath(".\Data\PrintImageData\")
         Dim defD As New OpenFileDialog()
-        Dim str01 As String = TextBox28.Text
-        defD.FileName = initialPath + str01
+        defD.FileName = initialPath + TextBox28.Text
         defD.InitialDirectory = initialPath
         defD.Title = "呼び込むファイルを選択してください"
 
@@ -770,8 +761,7 @@ Public Class Form31
     Private Sub Button23_Click(sender As Object, e As EventArgs) Handles Button23.Click
         Dim initialPath As String = Path.GetFullPath(".\Data\PrintImageData\")
         Dim defD As New OpenFileDialog()
-        Dim str01 As String = TextBox37.Text
-        defD.FileName = initialPath + str01
+        defD.FileName = initialPath + TextBox37.Text
         defD.InitialDirectory = initialPath
         defD.Title = "呼び込むファイルを選択してください"
 
@@ -791,8 +781,7 @@ Public Class Form31
     Private Sub Button26_Click(sender As Object, e As EventArgs) Handles Button26.Click
         Dim initialPath As String = Path.GetFullPath(".\Data\PrintImageData\")
         Dim defD As New OpenFileDialog()
-        Dim str01 As String = TextBox38.Text
-        defD.FileName = initialPath + str01
+        defD.FileName = initialPath + TextBox38.Text
         defD.InitialDirectory = initialPath
         defD.Title = "呼び込むファイルを選択してください"
 
@@ -1122,7 +1111,6 @@ Public Class Form31
 
         Dim sr As StreamReader = Nothing
         Dim s01 As String = System.IO.Path.GetFullPath(".\Data\LastTime\PrintFreeDataBackup01.txt")
-        Dim ofd As New OpenFileDialog()
         Try
             ' A missing file, an empty file (ReadLine returns Nothing, so Split fails) or a line
             ' with too few fields ends in the Catch with a message. Boxes filled before the
@@ -1134,8 +1122,8 @@ Public Class Form31
 
             '読み込んだものを各コントロールにセット
             Dim i As Integer = 0
-            ' Part 0 is the save time; it is read only to step past it.
-            Dim na As String = data(i) : i += 1
+            ' Part 0 is the save time and is skipped.
+            i += 1
             TextBox1.Text = data(i) : i += 1
             TextBox2.Text = data(i) : i += 1
             TextBox3.Text = data(i) : i += 1

@@ -359,7 +359,6 @@ Public Class Form7
             ' reported below.
             Dim str() = reader.ReadLine.Split(","c)
             '一行目取得(現在時刻、講師数)
-            Dim tn As String = str(0)
             ' Rows come from the count in the file, not Form1.num; a larger count fails on Rows(i)
             ' and leaves the rows loaded so far.
             Dim num123 = Integer.Parse(str(1))
