@@ -5,8 +5,8 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Repairs teacher clashes inside each row by swapping the cell at the clashing period with the
-    ''' same period in another row. It runs four passes over the same grid, one for each pairing of
+    ''' Repairs teacher clashes inside each slot by swapping the clashing class's cell with the same
+    ''' class's cell at another slot. It runs four passes over the same grid, one for each pairing of
     ''' teacher fields. Each pass sees the swaps made by the passes before it, so reordering the
     ''' passes changes the result.
     ''' </summary>
@@ -30,18 +30,18 @@ Partial Public Class Form1
         Dim retu As Integer
 
         tanni = 0
-        ' All loops run from the highest index down, so later groups, rows and periods are
+        ' All loops run from the highest index down, so later days, periods and classes are
         ' repaired first. Reversing the order would pick different swaps.
         For kA = 5 To 1 Step -1
             For retu = 7 To 1 Step -1
                 For senhide = 24 To 1 Step -1
-                    ' tanni is reset for each senhide, so at most one swap is made for each row
+                    ' tanni is reset for each senhide, so at most one swap is made for each slot
                     ' and senhide. Once it is set, every later candidate search for that senhide
                     ' exits at once.
                     tanni = 0
                     For jj = 24 To 1 Step -1
-                        ' A clash here is the same name in cellteach1 at senhide and in cellteach2
-                        ' at jj of one row. Only the jj cell is moved. It must not hold a fixed
+                        ' A clash here is the same name in cellteach1 of class senhide and in
+                        ' cellteach2 of class jj at one slot. Only the jj cell is moved. It must not hold a fixed
                         ' value from bcontd, "集" or "×", and must not have colour 3.
                         If cellteach1((kA - 1) * 7 + retu, senhide) = cellteach2((kA - 1) * 7 + retu, jj) And senhide <> jj And
                             cellvalue((kA - 1) * 7 + retu, jj) <> (bcontd(4)) And
@@ -54,15 +54,14 @@ Partial Public Class Form1
                             cellvalue((kA - 1) * 7 + retu, jj) <> (bcontd(6)) And
                             cellcolor((kA - 1) * 7 + retu, jj) <> 3 Then
 
-                            ' Candidate groups are tried from 5 down to 1, and this includes the
-                            ' clashing row's own group.
+                            ' Candidate days are tried from 5 down to 1, and this includes the
+                            ' clashing slot's own day.
                             A2a = 5
                             Do
-                                ' kA1a counts rows of group A2a that already hold the same lesson
-                                ' at period jj. Any match rules out the whole group, because a
-                                ' swap would put that lesson there twice. For the clashing row's
-                                ' own group it always stays 0, so that group is never ruled out
-                                ' here.
+                                ' kA1a counts periods of day A2a where class jj already has the
+                                ' same lesson. Any match rules out the whole day, because a swap
+                                ' would put that lesson there twice. For the clashing slot's own
+                                ' day it always stays 0, so that day is never ruled out here.
                                 kA1a = 0
                                 c2 = 7
                                 Do
@@ -73,7 +72,7 @@ Partial Public Class Form1
 
                                     c2 = 7
                                     Do
-                                        ' Once a swap is made, the remaining candidate rows are
+                                        ' Once a swap is made, the remaining candidate slots are
                                         ' skipped. The A2a and jj loops still run, but they cannot
                                         ' swap again until tanni is reset.
                                         If tanni = 1 Then Exit Do
@@ -99,25 +98,25 @@ Partial Public Class Form1
                                         ' The candidate must hold a different lesson, must not
                                         ' have colour 3 and must not hold "×" or a fixed value
                                         ' from bcontd. The moving teacher must have no "×" absence
-                                        ' mark at the candidate's row, nor the candidate's teacher
-                                        ' (tanni2) at the clashing row.
+                                        ' mark at the candidate's slot, nor the candidate's teacher
+                                        ' (tanni2) at the clashing slot.
                                         If cellvalue((kA - 1) * 7 + retu, jj) <> (cellvalue((A2a - 1) * 7 + c2, jj)) And cellcolor((A2a - 1) * 7 + c2, jj) <> 3 And cellabsence((A2a - 1) * 7 + c2, tanni1) <> ("×") And cellvalue((A2a - 1) * 7 + c2, jj) <> ("×") And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(2)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(1)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(3)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(4)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(5)) And cellvalue((A2a - 1) * 7 + c2, jj) <> (bcontd(6)) And cellabsence((kA - 1) * 7 + retu, tanni2) <> ("×") Then
                                             ' A1a counts reasons to reject the candidate over the
-                                            ' clashing group's seven periods; the swap follows only
+                                            ' clashing day's seven periods; the swap follows only
                                             ' when none is found.
                                             A1a = 0
                                             k = 7
                                             Do
                                                 ' Rejects the candidate if its lesson already
-                                                ' appears at period jj in row k of the clashing
-                                                ' group, the candidate's own row left out.
+                                                ' appears for class jj at period k of the clashing
+                                                ' day, the candidate's own slot left out.
                                                 If (cellvalue((A2a - 1) * 7 + c2, jj)) = (cellvalue((kA - 1) * 7 + k, jj)) And (A2a <> kA Or k <> c2) Then A1a = A1a + 1
                                                 ' These three scans reject the candidate in three
-                                                ' cases, checked across periods 1 to 24 of the
-                                                ' clashing row. Its first teacher appears among the
-                                                ' row's first teachers. Its second teacher appears
-                                                ' among the row's second teachers. Or its second
-                                                ' teacher appears among the row's first teachers.
+                                                ' cases, checked across classes 1 to 24 at the
+                                                ' clashing slot. Its first teacher appears among the
+                                                ' slot's first teachers. Its second teacher appears
+                                                ' among the slot's second teachers. Or its second
+                                                ' teacher appears among the slot's first teachers.
                                                 For s = 1 To 24
                                                     If cellteach1((kA - 1) * 7 + retu, s) = cellteach1((A2a - 1) * 7 + c2, jj) Then A1a = A1a + 1
                                                 Next s
@@ -130,9 +129,9 @@ Partial Public Class Form1
                                                 k = k - 1
                                             Loop Until k < 1
                                             If A1a = 0 And cellcolor((A2a - 1) * 7 + c2, jj) <> 3 Then
-                                                ' Changetwo is given the clashing row, the shared
-                                                ' period jj and the candidate row, so both cells
-                                                ' stay in the same period.
+                                                ' Changetwo is given the clashing slot, class jj and
+                                                ' the candidate slot, so the lesson stays in class
+                                                ' jj and only changes slot.
                                                 Changetwo((kA - 1) * 7 + (retu), jj, (A2a - 1) * 7 + c2)
                                                 tanni = 1
                                                 Exit Do
