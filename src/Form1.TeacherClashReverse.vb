@@ -41,8 +41,9 @@ Partial Public Class Form1
                     tanni = 0
                     For jj = 24 To 1 Step -1
                         ' A clash here is the same name in cellteach1 of class senhide and in
-                        ' cellteach2 of class jj at one slot. Only the jj cell is moved. It must not hold a fixed
-                        ' value from bcontd, "集" or "×", and must not have colour 3.
+                        ' cellteach2 of class jj at one slot. Only the jj cell is moved. It must
+                        ' not hold a fixed value from bcontd, "集" or "×", and must not have
+                        ' colour 3.
                         If cellteach1((kA - 1) * 7 + retu, senhide) = cellteach2((kA - 1) * 7 + retu, jj) And senhide <> jj And
                             cellvalue((kA - 1) * 7 + retu, jj) <> (bcontd(4)) And
                             cellvalue((kA - 1) * 7 + retu, jj) <> (bcontd(1)) And
